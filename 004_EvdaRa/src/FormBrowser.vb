@@ -1,0 +1,3 @@
+Public Class FormBrowser
+
+End Class
