@@ -95,7 +95,7 @@ namespace Utilities
         public static string conviertefecha(System.DateTime fecha)
         {
             //15/08/2005 10:08:33 AM convierte en 20050815 10:08:33
-            return fecha.Year + Strings.Format(fecha.Month, "00") + Strings.Format(fecha.Day, "00") + " " + Strings.Format(fecha.Hour, "00") + ":" + Strings.Format(fecha.Minute, "00") + ":" + fecha.Second;
+            return fecha.Year + Strings.Format(fecha.Month, "00") + Strings.Format(fecha.Day, "00") + " " + Strings.Format(fecha.Hour, "00") + ":" + Strings.Format(fecha.Minute, "00") + ":" + Strings.Format(fecha.Second, "00");
         }
     }
 }

@@ -13,7 +13,7 @@ namespace XMLtoPDF
     /// Builds a PDF from a volumetric control XML report. Every section reads attributes by
     /// position, so the table columns rely on the XML attribute order.
     /// </summary>
-    class GeneraPDFdeXML
+    public class GeneraPDFdeXML
     {
         /// <summary>
         /// Always writes "reporte_pdf.pdf" in the working directory, replacing any earlier file,

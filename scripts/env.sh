@@ -1,0 +1,28 @@
+# Sourced by run-tests.sh, start.sh and .ci/run: the environment the program and its tests run in here.
+ROOT=$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)
+export ROOT
+export NUGET_PACKAGES="${NUGET_PACKAGES:-$HOME/.nuget/packages}"
+export HOME="$ROOT/.run/home"
+export ODBCINI="$ROOT/database/odbc.ini"
+export MONO_IOMAP=all
+export http_proxy=http://127.0.0.1:18080
+export no_proxy=127.0.0.1,localhost
+mkdir -p "$HOME"
+
+# Writes the program's settings (HKCU\Software\VB and VBA Program Settings\PS2\Ini) into Mono's
+# registry file store. The licence values ck and licenciateltan are never written.
+seed_registry() {
+    local dir="$HOME/.mono/registry/CurrentUser/software/vb and vba program settings/ps2/ini"
+    mkdir -p "$dir"
+    {
+        echo "<values>"
+        while read -r name value; do
+            [ -n "$name" ] && printf '<value name="%s"\ntype="string">%s</value>\n' "$name" "$value"
+        done <<VALUES
+Server 127.0.0.1,14330
+User ps2
+Passwd ps2
+VALUES
+        echo "</values>"
+    } > "$dir/values.xml"
+}
