@@ -22,6 +22,16 @@ seed_registry() {
 Server 127.0.0.1,14330
 User ps2
 Passwd ps2
+passwd ps2
+SMTPServer 127.0.0.1
+SMTPPort 2525
+SMTPFrom controlvolumetrico@estacion.example
+CVAdmin admin@estacion.example
+usuarioweb estacion01
+pswwd portal01
+urlenvio http://recepcion.example/controlvolumetrico/recibir.php
+clavepemex 0000012345
+enviararchivos True
 VALUES
         echo "</values>"
     } > "$dir/values.xml"

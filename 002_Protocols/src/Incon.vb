@@ -158,7 +158,7 @@ Public Class Incon
                     Temp = ConvertFtoC(Val(response.Substring(0, 5)))
                     response = response.Substring(5)
 
-                    d.EndingTime = Fecha.ToShortTimeString
+                    d.EndingTime = Fecha
                     d.EndingVolumen = Vol
                     d.EndingTemp = Temp
 

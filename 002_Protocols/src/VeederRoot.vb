@@ -482,6 +482,7 @@ Public Class VeederRoot
         WaitForResponse()
         response = ""
         bufferIsReady = False
+        Return _isAlive
     End Function
 
     ''' <summary>
@@ -496,6 +497,7 @@ Public Class VeederRoot
         WaitForResponse()
         response = ""
         bufferIsReady = False
+        Return _isAlive
     End Function
 
     ''' <summary>

@@ -86,9 +86,9 @@ Public Class ChecarEnvios
             For int As Integer = 0 To Buffer.Length - 1
                 If band = "5" Then  'Esta es la primera vez que corremos la funcion iniciamos 
 
-                    If Buffer(int) = "t" Or Buffer(int) = "T" Or Buffer(int).ToString = Chr$(13) Or Buffer(int).ToString = Chr$(10) Then
+                    If Buffer(int) = "t" Or Buffer(int) = "T" Or Buffer(int).ToString = Chr(13) Or Buffer(int).ToString = Chr(10) Then
 
-                        If Buffer(int).ToString = Chr$(13) Or Buffer(int).ToString = Chr$(10) Then
+                        If Buffer(int).ToString = Chr(13) Or Buffer(int).ToString = Chr(10) Then
                             Continue For
                         End If
 
@@ -200,7 +200,7 @@ Public Class ChecarEnvios
         Dim OdbcReader As OdbcDataReader = Nothing
         Dim regg As RegistryKey
         Dim usuario As String
-        regg = Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
+        regg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
         usuario = Convert.ToString(regg.GetValue("clavepemex"))
         Dim Estacion As String = ""
         Try
@@ -257,7 +257,7 @@ Public Class ChecarEnvios
         Dim usuario As String
         Dim passe As String
         Dim fecha_act As Date
-        reg = Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
+        reg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
         usuario = Convert.ToString(reg.GetValue("clavepemex"))
         passe = Convert.ToString(reg.GetValue("pswwd"))
 
@@ -377,7 +377,7 @@ Public Class ChecarEnvios
         Dim Cambiar_empresa As String
         bini = 1
         Fecha_Ini.Value = DateAdd("d", -6, Fecha_Fin.Value)
-        reg = Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
+        reg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
         usuario = Convert.ToString(reg.GetValue("clavepemex"))
         passe = Convert.ToString(reg.GetValue("pswwd"))
         Cambiar_empresa = Convert.ToString(reg.GetValue("cemaster"))
@@ -399,7 +399,7 @@ Public Class ChecarEnvios
         Dim reg As RegistryKey
         Dim usuario As String
         Dim passe As String
-        reg = Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
+        reg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
         usuario = Convert.ToString(reg.GetValue("clavepemex"))
         passe = Convert.ToString(reg.GetValue("pswwd"))
         nombre_usuario.Text = usuario

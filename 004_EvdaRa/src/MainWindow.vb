@@ -297,6 +297,7 @@ herr:
                     TiempoRestanteEnvioLabel.Visible = False
                 End If
                 splash.SetStatus("Habilitando servidor de red...")
+                EnableServer()
 
                 splash.SetStatus("Dibujando Tanques...")
                 If aTanque.ThereIsCommunication Then
@@ -330,6 +331,10 @@ herr:
     End Sub
 
     Public Sub EnableServer()
+        ServerbackgroundThread = New ThreadStart(AddressOf Server.Main)
+        ServerbThread = New Thread(ServerbackgroundThread)
+        ServerbThread.IsBackground = True
+        ServerbThread.Start()
     End Sub
 
     Public Sub CalculateNextTimes()
