@@ -52,8 +52,9 @@ class Web(BaseHTTPRequestHandler):
     def do_POST(self):
         form = cgi.FieldStorage(fp=self.rfile, headers=self.headers, keep_blank_values=True,
                                 environ={'REQUEST_METHOD': 'POST', 'CONTENT_TYPE': self.headers['Content-Type']})
-        fields = {k: form[k].value for k in form.keys() if not form[k].filename}
-        files = [form[k] for k in form.keys() if form[k].filename]
+        names = dict.fromkeys(item.name for item in form.list)  # in the order posted
+        fields = {k: form[k].value for k in names if not form[k].filename}
+        files = [form[k] for k in names if form[k].filename]
         if not files:
             store('web/posts', '.json', json.dumps({'url': self.path, 'fields': fields}).encode())
             return self.answer(200, 'OK')
