@@ -54,7 +54,7 @@ namespace Utilities
                     if (!string.IsNullOrEmpty(attachment))
                         mail.Attachments.Add(new Attachment(attachment));
                     var client = new SmtpClient(Setting(reg, "SMTPServer", "localhost"), int.Parse(Setting(reg, "SMTPPort", "25")));
-                    client.Send(mail);
+                    try { client.Send(mail); } finally { mail.Attachments.Dispose(); }
                 }
                 return true;
             }

@@ -157,6 +157,7 @@ Public Class CapturaDescargas
             End If
         Next
         Conn.Close()
+        DataGridView1_RowsAdded(DataGridView1, Nothing) ' Mono raises RowsAdded before the new row's values are set
 
 
     End Sub
@@ -189,7 +190,7 @@ Public Class CapturaDescargas
                 MsgBox("Introduzca un total de documentos válido.", 48)
                 Exit Sub
             End If
-            If ImporteTextBox.Text <= 0 Then
+            If Val(ImporteTextBox.Text) <= 0 Then
                 MsgBox("Introduzca un Importe.", 48)
                 Exit Sub
             End If

@@ -1,6 +1,7 @@
 # Stand-in for the outside web services (IEPS rates, receiving service of the volumetric files, the support site's posts) and for the SMTP server.
 """HTTP: the proxy target of http_proxy=http://127.0.0.1:18080 (any host, routed by what is asked):
   GET  .../getIEPS.php   -> the rates JSON of data/ieps.txt
+  GET  .../actualizador.exe -> the update installer's stand-in (actualizador.cs, built by web.sh)
   POST with a file field -> an upload of a volumetric file: checks user/password (data/portal.txt) and that
                             the file is a well-formed zip holding an .XML, stores it under .run/web/uploads/
                             and answers "code|message" (1 accepted, 2 wrong user or password, 3 not a zip,
@@ -47,6 +48,14 @@ class Web(BaseHTTPRequestHandler):
     def do_GET(self):
         if urlsplit(self.path).path.endswith('getIEPS.php'):
             return self.answer(200, ''.join(datafile('ieps.txt')), 'application/json')
+        if urlsplit(self.path).path.endswith('/actualizador.exe'):
+            with open(os.path.join(RUN, 'actualizador.exe'), 'rb') as f:
+                body = f.read()
+            self.send_response(200)
+            self.send_header('Content-Type', 'application/octet-stream')
+            self.send_header('Content-Length', str(len(body)))
+            self.end_headers()
+            return self.wfile.write(body)
         self.answer(404, 'no encontrado')
 
     def do_POST(self):

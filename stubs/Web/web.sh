@@ -6,6 +6,7 @@ mkdir -p "$RUN/logs"
 case "$1" in
 start)
   [ -f "$RUN/web.pid" ] && kill -0 "$(cat "$RUN/web.pid")" 2>/dev/null && exit 0
+  [ "$RUN/actualizador.exe" -nt "$HERE/actualizador.cs" ] || mcs -out:"$RUN/actualizador.exe" "$HERE/actualizador.cs" >/dev/null || exit 1
   python3 -W ignore "$HERE/web.py" >"$RUN/logs/web.log" 2>&1 &
   echo $! >"$RUN/web.pid"
   for i in $(seq 50); do

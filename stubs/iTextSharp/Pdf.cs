@@ -11,6 +11,7 @@ namespace iTextSharp.text.pdf
         public static PdfWriter GetInstance(Document document, Stream os)
         {
             L.pdf.PdfWriter.GetInstance(document.D, os);
+            document.S = os;
             return new PdfWriter();
         }
     }

@@ -52,7 +52,8 @@ namespace iTextSharp.text
         public Document(Rectangle pageSize) { D = new L.Document(pageSize.R); }
         public void Open() => D.Open();
         public bool Add(IElement element) => D.Add(HandOn.Of(element));
-        public void Close() => D.Close();
+        internal System.IO.Stream S;
+        public void Close() { D.Close(); S?.Close(); }
     }
 
     public class Chunk : IElement, IHandsOn

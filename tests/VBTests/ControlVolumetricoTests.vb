@@ -43,18 +43,6 @@ Public Class ControlVolumetricoTests
         If Directory.Exists(reportes) Then Directory.Delete(reportes, True)
     End Sub
 
-    Private Shared Function Sql(ByVal sentencia As String, ByVal ParamArray valores() As Object) As Object
-        Using c As New OdbcConnection("Dsn=PS2;uid=ps2")
-            c.Open()
-            Using cmd As New OdbcCommand(sentencia, c)
-                For Each v As Object In valores
-                    cmd.Parameters.AddWithValue("?", If(TypeOf v Is DateTime, CDate(v).ToString("yyyy-MM-dd HH:mm:ss"), v))
-                Next
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     Private Shared Sub Lectura(ByVal tanque As String, ByVal volumen As Double, ByVal cuando As DateTime)
         Sql("INSERT INTO ExistenciasTemp (NoTanque, ClaveProducto, VolumenUtil, VolumenFondaje, VolumenAgua, VolumenDisponible, Temperatura, MedicionActual) VALUES (?, '32011', ?, 500, 10, ?, 21.5, ?)",
             tanque, volumen + 500, volumen, cuando)

@@ -17,18 +17,6 @@ Public Class ControllersTests
 
     Private ReadOnly reg As New Registry("Software\VB and VBA Program Settings\PS2\Ini")
 
-    Private Shared Function Sql(ByVal sentencia As String, ByVal ParamArray valores() As Object) As Object
-        Using c As New OdbcConnection("Dsn=PS2;uid=ps2")
-            c.Open()
-            Using cmd As New OdbcCommand(sentencia, c)
-                For Each v As Object In valores
-                    cmd.Parameters.AddWithValue("?", v)
-                Next
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     ''' <summary>Tanks 1 Magna, 2 Premium and 3 Diesel, as on the simulated console; the protocol given; no
     ''' readings, deliveries or alarms.</summary>
     Private Sub Estacion(ByVal protocolo As Integer)

@@ -3,25 +3,14 @@ Imports System.Data.Odbc
 ' Red reads ExistenciasTemp through cDAL (SQL Server stand-in); the forms read through DSN PS2 (ODBCINI).
 Public Class DatabaseTests
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using cn As New OdbcConnection("Dsn=PS2;uid=ps2")
-            cn.Open()
-            Dim cmd As New OdbcCommand(sql, cn)
-            For Each v In values
-                cmd.Parameters.AddWithValue("?", v)
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Sub Lectura(tanque As String, medicion As Date, volumen As Double)
-        Exec("insert into ExistenciasTemp (NoTanque, ClaveProducto, VolumenUtil, VolumenFondaje, VolumenAgua, VolumenDisponible, Temperatura, MedicionActual) values (?, '32011', ?, 500, 10, 9000, 21.5, ?)",
+        Sql("insert into ExistenciasTemp (NoTanque, ClaveProducto, VolumenUtil, VolumenFondaje, VolumenAgua, VolumenDisponible, Temperatura, MedicionActual) values (?, '32011', ?, 500, 10, 9000, 21.5, ?)",
              tanque, volumen, medicion.ToString("yyyyMMdd HH:mm:ss"))
     End Sub
 
     <Fact>
     Public Sub RedReadsTheNewestFreshReading()
-        Exec("insert into Tanques (Numero, Producto, Fondaje, Capacidad) values (91, 1, 500, 20000), (92, 3, 500, 30000)")
+        Sql("insert into Tanques (Numero, Producto, Fondaje, Capacidad) values (91, 1, 500, 20000), (92, 3, 500, 30000)")
         Try
             Lectura("91", Now.AddMinutes(-5), 1000)
             Lectura("91", Now, 1500)
@@ -41,14 +30,14 @@ Public Class DatabaseTests
             Assert.Contains(todos, Function(x) x.Numero = "91")
             Assert.DoesNotContain(todos, Function(x) x.Numero = "92")
         Finally
-            Exec("delete from ExistenciasTemp where NoTanque in ('91', '92')")
-            Exec("delete from Tanques where Numero in (91, 92)")
+            Sql("delete from ExistenciasTemp where NoTanque in ('91', '92')")
+            Sql("delete from Tanques where Numero in (91, 92)")
         End Try
     End Sub
 
     <Fact>
     Public Sub RecepcionEnTanqueReadsAsSeleccionDescargas()
-        Exec("insert into RecepcionEnTanque (NoTanque, ClaveProducto, VolumenRecepcion, FechaLlegada) values ('01', '32012', ?, '20261214 06:30:00')", "1234.567")
+        Sql("insert into RecepcionEnTanque (NoTanque, ClaveProducto, VolumenRecepcion, FechaLlegada) values ('01', '32012', ?, '20261214 06:30:00')", "1234.567")
         Try
             ' The query and reader calls of SeleccionDescargas.llenar_tabla.
             Dim cn As New OdbcConnection("Dsn=PS2;uid=ps2")
@@ -67,7 +56,7 @@ Public Class DatabaseTests
             Assert.Equal("1234.57", Format(da.GetDecimal(4), "#.##").ToString())
             cn.Close()
         Finally
-            Exec("delete from RecepcionEnTanque where FechaLlegada = '20261214 06:30:00'")
+            Sql("delete from RecepcionEnTanque where FechaLlegada = '20261214 06:30:00'")
         End Try
     End Sub
 
