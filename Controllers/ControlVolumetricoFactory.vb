@@ -143,6 +143,7 @@ Public Class ControlVolumetricoFactory
         Dim nombre As String = Path.GetFileName(zip)
         Ejecuta("DELETE FROM VolBitacoraEnvio WHERE NombreArchivo = ?", nombre)
         Ejecuta("INSERT INTO VolBitacoraEnvio (NombreArchivo, Fecha, Hora, Sha1, Enviado) VALUES (?, ?, ?, ?, 0)", nombre, fin, DateTime.Now.Hour, SHA1Class.FileHashString(zip))
+        Call New Registry(RegistryKey).SetKeyValue("GenerarTQS", "0")
         Return zip
     End Function
 
@@ -259,7 +260,8 @@ Public Class ControlVolumetricoFactory
             EscribeEXI(w, inicio, fin)
             EscribeREC(w, inicio, fin)
             EscribeVTA(w, inicio, fin)
-            EscribeTQS(w)
+            ' The tanks go out once after FormTanques saves them (GenerarTQS 1); GenerateFiles clears it.
+            If Texto(New Registry(RegistryKey).GetKeyValue("GenerarTQS")) = "1" Then EscribeTQS(w)
             EscribeDIS(w)
             w.WriteEndElement()
         End Using

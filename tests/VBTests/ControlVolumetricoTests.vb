@@ -31,7 +31,7 @@ Public Class ControlVolumetricoTests
     ''' <summary>The registry values as stubs/env.sh seeds them, and the ones these tests rely on.</summary>
     Private Sub Semilla()
         For Each v As String() In {({"clavepemex", "0000012345"}), ({"usuarioweb", "estacion01"}), ({"pswwd", "portal01"}), ({"rutaCER", ""}),
-                                   ({"urlenvio", "http://recepcion.example/cv/recibir.php"}), ({"SMTPServer", "127.0.0.1"}), ({"SMTPPort", "2525"}), ({"CVAdmin", "admin@estacion.example"})}
+                                   ({"urlenvio", "http://recepcion.example/cv/recibir.php"}), ({"SMTPServer", "127.0.0.1"}), ({"SMTPPort", "2525"}), ({"CVAdmin", "admin@estacion.example"}), ({"GenerarTQS", "0"})}
             reg.SetKeyValue(v(0), v(1))
         Next
     End Sub
@@ -90,6 +90,7 @@ Public Class ControlVolumetricoTests
         DatosDelDia()
         Dim cv As ControlVolumetricoFactory = Fabrica()
         cv.GeneraExistencias(dia)
+        reg.SetKeyValue("GenerarTQS", "1")
         Dim zip As String = cv.GenerateFiles(dia.AddMinutes(1))
         Dim nombre As String = Path.GetFileName(zip)
         Assert.Equal("20260310", nombre.Substring(38, 8))
@@ -113,6 +114,7 @@ Public Class ControlVolumetricoTests
         Assert.Equal(2, doc.SelectNodes("//cv:TQS", ns).Count)
         Assert.Equal("34006", doc.SelectNodes("//cv:TQS", ns)(1).Attributes("claveProducto").Value)
         Assert.Equal("02", doc.SelectSingleNode("//cv:DIS/@identificadorManguera", ns).Value)
+        Assert.Equal("0", reg.GetKeyValue("GenerarTQS"))
         Assert.Equal(SHA1Class.FileHashString(zip), Sql("SELECT Sha1 FROM VolBitacoraEnvio WHERE NombreArchivo = ? AND Enviado = 0 AND Fecha = ?", nombre, dia.AddHours(23).AddMinutes(59).AddSeconds(59)))
     End Sub
 
@@ -124,6 +126,7 @@ Public Class ControlVolumetricoTests
         Dim doc As New XmlDocument()
         doc.Load(Path.ChangeExtension(cv.GenerateFiles(dia), ".XML"))
         Assert.Equal(0, doc.GetElementsByTagName("EXI").Count)
+        Assert.Equal(0, doc.GetElementsByTagName("TQS").Count)
         Assert.Equal("0", doc.GetElementsByTagName("VTA")(0).Attributes("numTotalRegistrosDetalle").Value)
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM Existencias")) + CLng(Sql("SELECT COUNT(*) FROM sysResumen")))
     End Sub
