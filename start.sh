@@ -6,9 +6,8 @@ cd "$(dirname "$0")"
 source scripts/env.sh
 [ -f 004_EvdaRa/src/bin/Debug/EvdaRa.exe ] || dotnet build EvdaRa.sln -nologo -v q || exit 1
 seed_registry
-trap '"$ROOT/stubs/Console/console.sh" stop "$ROOT/.run/station"; "$ROOT/scripts/services.sh" stop' EXIT
+trap '"$ROOT/scripts/services.sh" stop' EXIT
 scripts/services.sh start || exit 1
-stubs/Console/console.sh start .run/station >/dev/null || exit 1
 cd .run/station
 xvfb=""
 [ -z "$DISPLAY" ] && xvfb="xvfb-run -a"

@@ -1,15 +1,10 @@
 #!/bin/bash
-# start|stop: the database, the SQL Server stand-in, the console simulator and the web and mail stand-ins.
+# start|stop: the database, the SQL Server stand-in, the console simulator (COM1 in the program's
+# working folder .run/station) and the web and mail stand-ins.
 cd "$(dirname "$0")/.."
 mkdir -p .run
-services="database/db.sh stubs/SqlServer/sqlserver.sh stubs/Console/console.sh stubs/Web/web.sh"
 if [ "$1" = start ]; then
-    for s in $services; do
-        [ -x "$s" ] && { "$s" start || exit 1; }
-    done
+    database/db.sh start && stubs/SqlServer/sqlserver.sh start && stubs/Console/console.sh start .run/station >/dev/null && stubs/Web/web.sh start
 else
-    for s in $(echo $services | tr ' ' '\n' | tac); do
-        [ -x "$s" ] && "$s" stop
-    done
+    stubs/Web/web.sh stop; stubs/Console/console.sh stop .run/station; stubs/SqlServer/sqlserver.sh stop; database/db.sh stop
 fi
-exit 0
