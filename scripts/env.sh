@@ -7,6 +7,10 @@ export ODBCINI="$ROOT/database/odbc.ini"
 export MONO_IOMAP=all
 export http_proxy=http://127.0.0.1:18080
 export no_proxy=127.0.0.1,localhost
+# The station's culture: Mono takes es-MX from LANG (the code formats and parses dates the Mexican way).
+export LANG=es_MX.UTF-8
+# The build's package restore goes to NuGet directly, not through the web stand-in's proxy.
+dotnet() { env -u http_proxy dotnet "$@"; }
 mkdir -p "$HOME"
 
 # Writes the program's settings (HKCU\Software\VB and VBA Program Settings\PS2\Ini) into Mono's
