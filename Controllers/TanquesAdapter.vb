@@ -165,14 +165,18 @@ Public Class TanquesAdapter
     ''' <summary>
     ''' The console's delivery reports become RecepcionEnTanque rows without Folio, with the
     ''' product key of the tank (none for a tank the database lacks); a delivery already stored for
-    ''' the same tank and arrival time is skipped. Then the console's reports are cleared. Red has no reports: the station that owns the console records them.
+    ''' the same tank and arrival time is skipped. Then the console's reports are cleared, only when
+    ''' some delivery was read: a report that timed out comes back without any. Red has no reports:
+    ''' the station that owns the console records them.
     ''' </summary>
     Public Sub ObtenerNuevasDescargas()
         Dim descargas As List(Of DeliveryInfo) = protocolo.DeliveryReport()
         If descargas Is Nothing Then Return
         Dim tanques As List(Of Tanque) = GetDBTanqs()
+        Dim leida As Boolean = False
         For Each d As DeliveryInfo In descargas
             If d Is Nothing OrElse d.TankNumber Is Nothing OrElse d.Deliveries = 0 Then Continue For
+            leida = True
             Dim numero As String = d.TankNumber.Trim().PadLeft(2, "0"c)
             Dim t As Tanque = tanques.Find(Function(x) x.Numero = numero)
             If CInt(Ejecuta("SELECT COUNT(*) FROM RecepcionEnTanque WHERE NoTanque = ? AND FechaLlegada = ?", numero, d.StartingTime)) = 0 Then
@@ -180,7 +184,7 @@ Public Class TanquesAdapter
                         numero, If(t Is Nothing, CObj(DBNull.Value), t.ClaveProducto), d.StartingVolumen, d.EndingVolumen, d.EndingVolumen - d.StartingVolumen, d.EndingTemp, d.StartingTime)
             End If
         Next
-        protocolo.ClearDeliveryReports()
+        If leida Then protocolo.ClearDeliveryReports()
     End Sub
 
     ''' <summary>

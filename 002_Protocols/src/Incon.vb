@@ -356,6 +356,8 @@ Public Class Incon
         Do Until bufferIsReady Or count > timeout
             count += 1
             Thread.Sleep(100)
+            ' Mono never raises SerialPort.DataReceived: what has arrived is handed to the handler here.
+            If Serial.IsOpen AndAlso Serial.BytesToRead > 0 Then Serial_DataReceived(Serial, Nothing)
         Loop
 
         If count >= timeout Then

@@ -605,6 +605,8 @@ Public Class VeederRoot
         While bufferIsReady = False And numberOfTimes <= timeout
             numberOfTimes += 1
             System.Threading.Thread.Sleep(100)
+            ' Mono never raises SerialPort.DataReceived: what has arrived is handed to the handler here.
+            If Serial.IsOpen AndAlso Serial.BytesToRead > 0 Then Serial_DataReceived(Serial, Nothing)
         End While
 
         ' A timeout marks the console unreachable until the next successful write.

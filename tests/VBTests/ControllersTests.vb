@@ -2,7 +2,6 @@ Imports System.Data.Odbc
 Imports System.IO
 Imports System.IO.Ports
 Imports System.Reflection
-Imports System.Threading
 Imports System.Windows.Forms
 Imports Classes
 Imports Controllers
@@ -16,6 +15,10 @@ Public Class ControllersTests
     Implements IDisposable
 
     Private ReadOnly reg As New Registry("Software\VB and VBA Program Settings\PS2\Ini")
+
+    Public Sub New()
+        EvdaRa.My.MySettings.Default("PS2ConnectionString") = "Dsn=PS2;uid=ps2" ' see StartTests.New
+    End Sub
 
     ''' <summary>Tanks 1 Magna, 2 Premium and 3 Diesel, as on the simulated console; the protocol given; no
     ''' readings, deliveries or alarms.</summary>
@@ -33,44 +36,39 @@ Public Class ControllersTests
     End Sub
 
     ''' <summary>
-    ''' A console simulator of its own (stubs/Console/console.sh, fresh data) behind a pty linked as COM1 in a
-    ''' temporary folder, and a port on it. Mono never raises SerialPort.DataReceived, so a thread raises it
-    ''' (the protocol's own handler runs) whenever the simulator's reply is waiting. The test process needs
-    ''' LD_PRELOAD=.run/ptyshim.so (console.sh builds it).
+    ''' A console simulator of its own (stubs/Console/console.sh, fresh data from the file given) behind a pty linked
+    ''' as COM1 in a temporary folder, which becomes the working folder, and the port that the program takes there:
+    ''' Configuracion.GetPort (volOpciones.Puerto 1, COM1). The test process needs LD_PRELOAD=.run/ptyshim.so
+    ''' (console.sh builds it).
     ''' </summary>
     Private Class Consola
         Implements IDisposable
         Public ReadOnly Puerto As SerialPort
         Private ReadOnly carpeta As String = Path.Combine(Path.GetTempPath(), "consola" & Guid.NewGuid().ToString("N"))
-        Private activa As Boolean = True
+        Private ReadOnly anterior As String = Environment.CurrentDirectory
+        Private ReadOnly raiz As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
 
-        Public Sub New()
-            Script("start")
-            Puerto = New SerialPort(Path.Combine(carpeta, "COM1"), 9600, Parity.None, 8, StopBits.One)
-            Dim raise As MethodInfo = GetType(SerialPort).GetMethod("OnDataReceived", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(SerialDataReceivedEventArgs)}, Nothing)
-            Dim args As Object = Activator.CreateInstance(GetType(SerialDataReceivedEventArgs), BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {SerialData.Chars}, Nothing)
-            Dim t As New Thread(Sub()
-                                    While activa
-                                        Try
-                                            If Puerto.IsOpen AndAlso Puerto.BytesToRead > 0 Then raise.Invoke(Puerto, {args})
-                                        Catch
-                                        End Try
-                                        Thread.Sleep(20)
-                                    End While
-                                End Sub)
-            t.IsBackground = True
-            t.Start()
+        Public Sub New(Optional ByVal datos As String = "console-data.json")
+            Script("start", datos)
+            Environment.CurrentDirectory = carpeta
+            Using f As New EvdaRa.Configuracion()
+                Puerto = f.GetPort()
+            End Using
         End Sub
 
-        Private Sub Script(ByVal accion As String)
-            Dim raiz As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
-            Using p As Process = Process.Start(New ProcessStartInfo("bash", String.Format("-c ""'{0}/stubs/Console/console.sh' {1} '{2}' >/dev/null""", raiz, accion, carpeta)) With {.UseShellExecute = False})
+        Private Sub Script(ByVal accion As String, Optional ByVal datos As String = "")
+            Using p As Process = Process.Start(New ProcessStartInfo("bash", String.Format("-c ""'{0}/stubs/Console/console.sh' {1} '{2}' '{0}/stubs/Console/{3}' >/dev/null""", raiz, accion, carpeta, datos)) With {.UseShellExecute = False})
                 p.WaitForExit()
             End Using
         End Sub
 
+        ''' <summary>The simulator's log: each command it received.</summary>
+        Public Function Comandos() As String
+            Return File.ReadAllText(Path.Combine(raiz, ".run", "logs", "console" & carpeta.Replace("/"c, "_"c) & ".log"))
+        End Function
+
         Public Sub Dispose() Implements IDisposable.Dispose
-            activa = False
+            Environment.CurrentDirectory = anterior
             If Puerto.IsOpen Then Puerto.Close()
             Script("stop")
             Directory.Delete(carpeta, True)
@@ -156,6 +154,30 @@ Public Class ControllersTests
             Sql("DELETE FROM RecepcionEnTanque")
             a.ObtenerNuevasDescargas()
             Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM RecepcionEnTanque")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InconStationGivesTheConsolesTanksAndLastDeliveries()
+        Estacion(1)
+        Using c As New Consola()
+            Dim a As New TanquesAdapter(c.Puerto)
+            Assert.Equal({15234.0, 8120.0, 30050.0}, a.GetDBTanqs().Select(Function(t) t.VolumenDisponible))
+            a.ObtenerNuevasDescargas()
+            Assert.Equal("01 5200.000 15250.000|02 6000.000 8150.000", Sql("SELECT STRING_AGG(CONCAT_WS(' ', NoTanque, VolumenInicial, VolumenFinal), '|' ORDER BY NoTanque) FROM RecepcionEnTanque"))
+        End Using
+    End Sub
+
+    ''' <summary>A console that never answers: the delivery report times out, and its reports are not cleared.</summary>
+    <Fact>
+    Public Sub SilentConsoleDeliveryReportsAreNotCleared()
+        Estacion(1)
+        Using c As New Consola("console-silent.json")
+            Dim a As New TanquesAdapter(c.Puerto)
+            a.ObtenerNuevasDescargas()
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM RecepcionEnTanque")))
+            Assert.Contains("'100' -> (silent)", c.Comandos())
+            Assert.DoesNotContain("'160'", c.Comandos())
         End Using
     End Sub
 

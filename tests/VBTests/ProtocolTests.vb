@@ -1,6 +1,4 @@
 Imports System.IO.Ports
-Imports System.Reflection
-Imports System.Threading
 Imports Classes
 Imports Protocols
 
@@ -43,31 +41,11 @@ Public Class ProtocolTests
         sim = fixture
     End Sub
 
-    ''' <summary>
-    ''' Mono never raises SerialPort.DataReceived, so while the call waits for its reply a thread raises the protocol's
-    ''' own private handler Serial_DataReceived (by reflection) whenever bytes have come and no full reply is buffered.
-    ''' </summary>
+    ''' <summary>Runs one request on the simulator's port (the protocol reads the reply itself), then closes the port.</summary>
     Private Function Ask(Of R)(protocol As IProtocol, request As Func(Of R)) As R
-        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
-        Dim handler = protocol.GetType().GetMethod("Serial_DataReceived", flags)
-        Dim ready = protocol.GetType().GetField("bufferIsReady", flags)
-        Dim port As SerialPort = protocol.GetType().GetProperty("Serial", flags).GetValue(protocol)
-        Dim done = False
-        Dim pump As New Thread(Sub()
-                                   Do Until done
-                                       Try ' a failure here shows as the call's timeout
-                                           If port.IsOpen AndAlso port.BytesToRead > 0 AndAlso Not ready.GetValue(protocol) Then handler.Invoke(protocol, {Nothing, Nothing})
-                                       Catch ex As Exception
-                                       End Try
-                                       Thread.Sleep(20)
-                                   Loop
-                               End Sub)
-        pump.Start()
         Try
             Return request()
         Finally
-            done = True
-            pump.Join()
             protocol.Close()
         End Try
     End Function
