@@ -588,7 +588,11 @@ Public Class Configuracion
 
     Private Sub AddNewRow()
 
-        Me.RecepcionEnTanqueBindingSource.AddNew()
+        Dim nueva As Object = Me.RecepcionEnTanqueBindingSource.AddNew()
+        ' The date picker's binding needs a date in the new row: the one it shows.
+        nueva.Row.FechaLlegada = FechaLlegadaDateTimePicker.Value
+        ' Mono leaves the position on the row shown before; .NET moves it to the added row.
+        Me.RecepcionEnTanqueBindingSource.Position = Me.RecepcionEnTanqueBindingSource.IndexOf(nueva)
 
         Dim row As PS2DataSet.RecepcionEnTanqueRow = RecepcionEnTanqueBindingSource.Current.Row
 

@@ -75,4 +75,12 @@ Public Class FormTanques
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
         Me.Close()
     End Sub
+
+    ''' <summary>
+    ''' The navigator's Add button shows the row it added. Mono's BindingSource.AddNew leaves the
+    ''' position on the row shown before, where .NET moves it to the new row.
+    ''' </summary>
+    Private Sub TanquesBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles TanquesBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(TanquesBindingSource(e.NewIndex), DataRowView).IsNew Then TanquesBindingSource.Position = e.NewIndex
+    End Sub
 End Class

@@ -101,32 +101,35 @@ Public Class ScreensATests
         Assert.Equal({Nothing, Nothing}, {reg.GetKeyValue("timercheck"), reg.GetKeyValue("actualizarieps")})
     End Sub
 
-    ''' <summary>The password evdeno opens the hidden tab; its insert stores a manual delivery.</summary>
+    ''' <summary>The password evdeno opens the hidden tab; its insert stores a manual delivery, and the next one
+    ''' goes into a row of its own.</summary>
     <Fact>
-    Public Sub ConfiguracionHiddenTabInsertsAManualDelivery()
+    Public Sub ConfiguracionHiddenTabInsertsManualDeliveries()
         Dim f = Abre(New Configuracion())
         f.PasswdTextBox.Text = "evdeno"
         Assert.Contains(f.TabPage3, f.TabControl1.TabPages.Cast(Of TabPage))
-        ' Opening the tab creates the handle of FechaLlegadaDateTimePicker, whose binding then meets the
-        ' new row's DBNull date: Mono throws (.NET reports it through BindingComplete for formatting-enabled
-        ' bindings), so that thread exception is kept here instead of closing every form.
+        ' Opening the tab creates the handle of FechaLlegadaDateTimePicker, whose binding reads the new row's date.
         Dim errores As New List(Of Exception)
         Dim guarda As Threading.ThreadExceptionEventHandler = Sub(o, e) errores.Add(e.Exception)
         AddHandler Application.ThreadException, guarda
         f.TabControl1.SelectedTab = f.TabPage3
         RemoveHandler Application.ThreadException, guarda
-        Assert.All(errores, Sub(e) Assert.IsType(Of InvalidCastException)(e))
-        Escribe(f.NoTanqueTextBox, "4")
-        Escribe(f.ClaveProductoTextBox, "32011")
-        Escribe(f.VolumenInicialTextBox, "1000")
-        Escribe(f.VolumenFinalTextBox, "3500.5")
-        Escribe(f.TemperaturaTextBox, "21.5")
-        f.FechaLlegadaDateTimePicker.Value = #3/12/2026 8:15:00 AM#
+        Assert.Empty(errores)
         Try
-            Assert.Equal({"La captura manual se realizo con éxito"}, Llama(f, "InsertDescargaButton_Click"))
-            Assert.Equal("32011|1000.000|2500.500|21.500|2026-03-12 08:15:00", Consulta("SELECT ClaveProducto || '|' || VolumenInicial || '|' || VolumenRecepcion || '|' || Temperatura || '|' || FechaLlegada FROM RecepcionEnTanque WHERE NoTanque = '04'"))
+            For Each d In {New With {.Tanque = "4", .Inicial = "1000", .Final = "3500.5", .Fecha = #3/12/2026 8:15:00 AM#},
+                           New With {.Tanque = "5", .Inicial = "200", .Final = "900", .Fecha = #3/13/2026 9:30:00 AM#}}
+                Escribe(f.NoTanqueTextBox, d.Tanque)
+                Escribe(f.ClaveProductoTextBox, "32011")
+                Escribe(f.VolumenInicialTextBox, d.Inicial)
+                Escribe(f.VolumenFinalTextBox, d.Final)
+                Escribe(f.TemperaturaTextBox, "21.5")
+                f.FechaLlegadaDateTimePicker.Value = d.Fecha
+                Assert.Equal({"La captura manual se realizo con éxito"}, Llama(f, "InsertDescargaButton_Click"))
+            Next
+            Assert.Equal("04|32011|1000.000|2500.500|21.500|2026-03-12 08:15:00 05|32011|200.000|700.000|21.500|2026-03-13 09:30:00",
+                         Consulta("SELECT STRING_AGG(NoTanque || '|' || ClaveProducto || '|' || VolumenInicial || '|' || VolumenRecepcion || '|' || Temperatura || '|' || FechaLlegada, ' ' ORDER BY NoTanque) FROM RecepcionEnTanque WHERE NoTanque IN ('04', '05')"))
         Finally
-            Consulta("DELETE FROM RecepcionEnTanque WHERE NoTanque = '04'")
+            Consulta("DELETE FROM RecepcionEnTanque WHERE NoTanque IN ('04', '05')")
         End Try
     End Sub
 
@@ -194,6 +197,26 @@ Public Class ScreensATests
             Assert.Equal("1", reg.GetKeyValue("GenerarTQS"))
         Finally
             Consulta("DELETE FROM Tanques WHERE Numero = 94")
+        End Try
+    End Sub
+
+    ''' <summary>The navigator's Add button shows the row it added: the tank typed in is stored as a new tank,
+    ''' and the tank shown before is unchanged.</summary>
+    <Fact>
+    Public Sub FormTanquesAddButtonStoresANewTank()
+        Consulta("INSERT INTO Tanques (Numero, Producto, Fondaje, Capacidad) VALUES (94, 1, 500, 20000)")
+        Try
+            Dim f = Abre(New FormTanques())
+            f.TanquesBindingSource.Position = f.TanquesBindingSource.Find("Numero", 94)
+            f.BindingNavigatorAddNewItem.PerformClick()
+            Escribe(f.NumeroTextBox, "95")
+            Escribe(f.ProductoComboBox, 2S)
+            Escribe(f.FondajeTextBox, "450")
+            Escribe(f.CapacidadTextBox, "15000")
+            Assert.Equal({"Los cambios fueron guardados con éxito"}, Llama(f, "TanquesBindingNavigatorSaveItem_Click"))
+            Assert.Equal("94|1|20000.000 95|2|15000.000", Consulta("SELECT STRING_AGG(Numero || '|' || Producto || '|' || Capacidad, ' ' ORDER BY Numero) FROM Tanques WHERE Numero IN (94, 95)"))
+        Finally
+            Consulta("DELETE FROM Tanques WHERE Numero IN (94, 95)")
         End Try
     End Sub
 
