@@ -234,6 +234,8 @@ Public Class CapturaDescargas
 
             Catch ex As Exception
 
+            Finally
+                con.Close()
             End Try
 
             If tmp <> "9999" Then
@@ -276,6 +278,7 @@ Public Class CapturaDescargas
             ' Every call rewrites the same foliounico rows, so after extra documents the rows hold
             ' the last document's data.
             retraso = Update_datos(datos)
+            If retraso = 0 Then Exit Sub
 
             If Val(TotalDocumentosTextBox.Text) > 1 Then
 
@@ -287,6 +290,7 @@ Public Class CapturaDescargas
                     DescargasDobles.ShowDialog(Me)
                     datos = DescargasDobles.datos
                     retraso = Update_datos(datos)
+                    If retraso = 0 Then Exit Sub
 
                 Next
             End If
@@ -332,6 +336,7 @@ Public Class CapturaDescargas
 
                 If (folio > 0) Then
 
+                    Conn.Close()
                     Conn = New OdbcConnection("Dsn=PS2;uid=ps2")
                     Conn.Open()
                     Sql = "Update RecepcionEnTanque SET RFC = ?, ClaveCliente = ?, TAD = ?, TipoDocumento = ?, FechaDocumento = ?, Folio = ?, VolumenPemex = ?, claveVehiculo = ?, TotalDocumentos = ?, Importe = ? WHERE foliounico =" & folio.ToString()

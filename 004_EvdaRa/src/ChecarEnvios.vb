@@ -220,6 +220,9 @@ Public Class ChecarEnvios
 
             ErrorHandler.WriteEventLog(sqle.ToString, EventLogEntryType.Error)
 
+        Finally
+            If OdbcReader IsNot Nothing Then OdbcReader.Close()
+            cnx.Close()
         End Try
 
         Dim correo As New MailMessage()
@@ -241,13 +244,16 @@ Public Class ChecarEnvios
 
         Dim smtp As New SmtpClient("smtp.gmail.com")
         smtp.Port = 587
-        smtp.Credentials = New System.Net.NetworkCredential("avisos", "<SMTP_PASSWORD>")
+        smtp.Credentials = New System.Net.NetworkCredential(Convert.ToString(regg.GetValue("SMTPAvisosUsuario")), Convert.ToString(regg.GetValue("SMTPAvisosPasswd")))
         smtp.EnableSsl = True
         Try
             smtp.Send(correo)
         Catch ex As SmtpException
             MsgBox("No se pudo Enviar la notificacion a SISVOL, Favor de LLamar a nuestras oficinas, el dia de ayer no entraron los archivos correctamente, Es muy importante su colaboración", MsgBoxStyle.Critical)
             termino = True
+        Finally
+            correo.Dispose()
+            smtp.Dispose()
         End Try
 
     End Sub
@@ -287,7 +293,7 @@ Public Class ChecarEnvios
                         End If
 
                     Else
-                        If usuario <> "" And passe <> "" Then
+                        If nombre_usuario.Text <> "" And contraseña_usuario.Text <> "" Then
                             WebBrowser1.Document.GetElementById("usuario").InnerText = nombre_usuario.Text
 
                             WebBrowser1.Document.GetElementById("contrasena").InnerText = contraseña_usuario.Text
@@ -331,7 +337,7 @@ Public Class ChecarEnvios
 
         End If
         If ecr = 2 Then
-            fecha_act = CType(Format(Now, "dd/MM/yyyy"), Date)
+            fecha_act = Now.Date
             Try
                 WebBrowser1.Document.GetElementById("fini").InnerText = Format(Fecha_Ini.Value, "dd/MM/yyyy")
                 WebBrowser1.Document.GetElementById("ffin").InnerText = Format(Fecha_Fin.Value, "dd/MM/yyyy")
@@ -362,7 +368,7 @@ Public Class ChecarEnvios
         Dim temp As Date
         temp = Fecha_Ini.Value
         temp = DateAdd("d", 7, temp)
-        If CType(Format(temp, "dd/MM/yyyy"), Date) > CType(Format(Fecha_Fin.Value, "dd/MM/yyyy"), Date) Then
+        If temp.Date > Fecha_Fin.Value.Date Then
             Return True
         Else
             Return False
@@ -409,6 +415,7 @@ Public Class ChecarEnvios
         ListBox1.Items.Clear()
         Tabla.Rows.Clear()
         If passe <> "" Then
+            termino = False
             Try
 
                 WebBrowser1.Navigate("http://www.comercialrefinacion.pemex.com/portal") 'entra a la pag de logeo				
@@ -417,7 +424,6 @@ Public Class ChecarEnvios
                 ErrorHandler.WriteEventLog(ex.ToString(), EventLogEntryType.Error)
                 termino = True
             End Try
-            termino = False
             While termino = False
                 Application.DoEvents()
             End While

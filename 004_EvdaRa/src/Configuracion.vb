@@ -298,7 +298,7 @@ Public Class Configuracion
 
                     serial.PortName = PortNameComboBox.Text
 
-                    serial.StopBits = System.IO.Ports.StopBits.One
+                    serial.StopBits = StopBitsComboBox.SelectedValue
                     serial.RtsEnable = True
                     serial.DtrEnable = True
                     serial.Handshake = Handshake.XOnXOff
@@ -386,7 +386,7 @@ Public Class Configuracion
     Private Function SaveDBConfig() As Boolean
         Try
 
-            SaveConfig()
+            If Not SaveConfig() Then Return False
 
             Validate()
 
@@ -427,6 +427,7 @@ Public Class Configuracion
                         PS3.CVEnvio.Utilerias.ValidaCertificados(txtRutaCER.Text, txtRutaKEY.Text, txtClavePrivada.Text, ClaveClienteTextBox.Text, ClavePortalTextBox.Text, "")
                     Catch ex As Exception
                         MsgBox("Ocurrio un error al validar los certificados : " & ex.Message, MsgBoxStyle.Critical)
+                        Return
                     End Try
 
 
@@ -511,14 +512,14 @@ Public Class Configuracion
         Dim validarR As Object = reg.GetKeyValue("buscardescargas")
         Dim checarenv As Object = reg.GetKeyValue("checarEnvios")
 
-        If PasswdTextBox.Text = "evdeno" Then
+        If SHA1Class.HashString(PasswdTextBox.Text) = "F9C38F3867463F4BE21A0B8F96AC688668C360F9" Then
             TabControl1.TabPages.Add(TabPage3)
             AddNewRow()
         Else
             TabControl1.TabPages.Remove(TabPage3)
         End If
 
-        If PasswdTextBox.Text.ToString = "S1SV0L" Then
+        If SHA1Class.HashString(PasswdTextBox.Text.ToString) = "ADC67E7A4F372DE9FC041F1B4E5475EA7650061C" Then
             TabControl1.TabPages.Add(TabPage4)
             If checarenv.ToString = "Si" Then
                 ChecadorEnvios.Checked = True
@@ -718,7 +719,7 @@ Public Class Configuracion
     End Function
     Private Sub btnActualizar_Click(sender As Object, e As EventArgs) Handles btnActualizar.Click
         Dim dir As String = My.Application.Info.DirectoryPath
-        Dim Archivo As String = "http://updates.example/public/ralsavik/update/actualizador.exe"
+        Dim Archivo As String = "https://updates.example/public/ralsavik/update/actualizador.exe"
 
         Dim archivo2 As String = "actualizador.exe"
 

@@ -131,9 +131,10 @@ Public Class FormBitacora
         ' date, nothing runs.
         Do Until fechaInicial.CompareTo(fechaFinal) > 0
             Dim dt As DataTable = Nothing
-            ' The day's log rows are deleted before the files are generated again, and the query
-            ' result is ignored. If GenerateFiles then fails, the deleted rows stay gone.
-            If cDAL.EjecutaQuery("delete volbitacoraenvio where fecha between '" + cDAL.conviertefecha(fechaInicial) + "' and '" + cDAL.conviertefecha(fechaInicial.AddDays(1)) + "'", dt) Then
+            ' The day's log rows (00:00:00 to 23:59:59) are deleted before the files are generated
+            ' again, and the query result is ignored. If GenerateFiles then fails, the deleted rows
+            ' stay gone.
+            If cDAL.EjecutaQuery("delete volbitacoraenvio where fecha between '" + cDAL.conviertefecha(fechaInicial.Date) + "' and '" + cDAL.conviertefecha(fechaInicial.Date.AddDays(1).AddSeconds(-1)) + "'", dt) Then
 
             End If
             Try
@@ -228,13 +229,21 @@ Public Class FormBitacora
     End Sub
 
     Public Sub GenerarArchivoMensual()
-        Me.Cursor = Cursors.WaitCursor
-
-        cvController.GenerarXMLMensual(GetIniDate(), GetFinalDate())
-
-        Me.Cursor = Cursors.Default
-
-        SetEnabled(True)
+        ' This runs on a worker thread: the cursor and the pickers are touched on the UI thread.
+        Dim fechaInicial, fechaFinal As DateTime
+        Me.Invoke(Sub()
+                      Me.Cursor = Cursors.WaitCursor
+                      fechaInicial = GetIniDate()
+                      fechaFinal = GetFinalDate()
+                  End Sub)
+        Try
+            cvController.GenerarXMLMensual(fechaInicial, fechaFinal)
+        Catch ex As Exception
+            ErrorHandler.WriteEventLog("GenerarArchivoMensual: " & ex.ToString(), EventLogEntryType.Error)
+        Finally
+            Me.Invoke(Sub() Me.Cursor = Cursors.Default)
+            SetEnabled(True)
+        End Try
     End Sub
 
 End Class

@@ -108,7 +108,7 @@ herr:
         Dim w As Long = Err.Number
         Dim v As String = Err.Source
         v = "ZenriTor.modUtils.EsVersionNUeva" & IIf(Erl() <> 0, " on line " & Erl(), "") & vbNewLine & v
-        MsgBox(Err(), CType(-1, MsgBoxStyle), v)
+        MsgBox(s, MsgBoxStyle.Critical, v)
     End Function
     Public Sub crearTablaTemp()
         Try
@@ -370,6 +370,8 @@ herr:
         End Try
     End Sub
 
+    Private facturasBuscadas As Date
+
     Private Sub PoleoTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PoleoTimer.Tick
         Dim systemdate As Date
         systemdate = Date.Now
@@ -380,7 +382,7 @@ herr:
                 ' The label text is the only store of the next send time. It must parse back from
                 ' the dd-MM-yyyy HH:mm:ss format written in CalculateNextTimes. Otherwise
                 ' NextSending stays at DateTime.MinValue.
-                Date.TryParse(EnvioTimeLabel.Text, NextSending)
+                Date.TryParseExact(EnvioTimeLabel.Text, "dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.None, NextSending)
 
                 Dim diferencia As TimeSpan
                 diferencia = NextSending.Subtract(Date.Now())
@@ -399,7 +401,8 @@ herr:
 
             'AUTO-BUSCAR FACTURAS VENCIDAS 
             'Esto es para cada ejecutar la verificacion de Facturas asociadas a las descargas de Pipas cada viernes a las 9 AM
-            If systemdate.DayOfWeek = DayOfWeek.Friday And systemdate.Hour = 9 And systemdate.Minute = 0 And systemdate.Second = 0 Then
+            If systemdate.DayOfWeek = DayOfWeek.Friday And systemdate.Hour = 9 And facturasBuscadas <> systemdate.Date Then
+                facturasBuscadas = systemdate.Date
                 Dim t1 As New Thread(AddressOf Utilities.Util.BuscarFacturasVencidas)
                 t1.IsBackground = True
                 t1.Start()
@@ -408,8 +411,8 @@ herr:
 
 
             Dim NextCutoff As DateTime
-            If DateTime.TryParse(CorteTimeLabel.Text, NextCutoff) Then
-                NextCutoff = DateTime.Parse(CorteTimeLabel.Text)
+            If DateTime.TryParseExact(CorteTimeLabel.Text, "dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.None, NextCutoff) Then
+                NextCutoff = DateTime.ParseExact(CorteTimeLabel.Text, "dd-MM-yyyy HH:mm:ss", Globalization.CultureInfo.CurrentCulture)
 
             End If
             Dim dif As TimeSpan
@@ -483,14 +486,15 @@ herr:
         Dim rkIEPS As Microsoft.Win32.RegistryKey
         rkIEPS = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
         Dim var As Object = rkIEPS.GetValue("actualizarieps")
+        rkIEPS.Close()
         If var Is Nothing Then
 
         Else
             ' The month changes after adding one day only when fechahora is the last day of a
-            ' month. For example, 31 Jan plus 1 day gives Feb, and 1 < 2.
+            ' month. For example, 31 Jan plus 1 day gives Feb, and 31 Dec gives Jan.
             Dim mesAct As Integer = fechahora.Month
             Dim mes As Integer = fechahora.AddDays(1).Month
-            If mesAct < mes Then
+            If mesAct <> mes Then
                 ErrorHandler.WriteEventLog("No metemos para actualizar el IEPS", EventLogEntryType.Information)
                 Utilerias.GetIEPS.getIEPS()
             End If
@@ -504,8 +508,9 @@ herr:
         Try
             ' PoleoTimer.Enabled serves as the busy flag. While a cut-off, refresh or send has it
             ' off, a new send request is ignored. It is turned back on by ShowLabels(True) from
-            ' the Sent handler.
-            If PoleoTimer.Enabled = True Then
+            ' the Sent handler. A refresh or scan turns it on too, so a send still running is
+            ' also checked.
+            If PoleoTimer.Enabled = True AndAlso (bThread Is Nothing OrElse Not bThread.IsAlive) Then
                 ErrorHandler.WriteEventLog("Entrando al If de RealizarEnvio", EventLogEntryType.Information)
                 PoleoTimer.Enabled = False
                 StatusLabel.Text = "Enviando Archivos..."
@@ -549,7 +554,7 @@ herr:
 
     End Sub
 
-    Private Sub CorteLabel_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CorteLabel.DoubleClick
+    Private Sub CorteLabel_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         RealizarCorte()
 
 
@@ -787,7 +792,7 @@ herr:
     Public Sub DoPost()
         Try
             Dim reg As New Registry("Software\VB and VBA Program Settings\PS2\Ini")
-            Dim formsender As Utilities.PostSubmitter = New Utilities.PostSubmitter("http://www.soporte.example/testintconn.php")
+            Dim formsender As Utilities.PostSubmitter = New Utilities.PostSubmitter("https://www.soporte.example/testintconn.php")
             formsender.AddPostParameter("estacion", cvController.EstacionServicio)
             formsender.AddPostParameter("licencia", reg.GetKeyValue("licenciateltan"))
             formsender.AddPostParameter("clavecliente", cvController.ClaveClientePEMEX)
@@ -913,6 +918,7 @@ herr:
         Dim rkTimerCheck As Microsoft.Win32.RegistryKey
         rkTimerCheck = My.Computer.Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini")
         Dim var As Object = rkTimerCheck.GetValue("timercheck")
+        rkTimerCheck.Close()
         If var Is Nothing Then
         Else
             Utilities.ErrorHandler.WriteEventLog("Entramos a checar archivos pendientes por generar", EventLogEntryType.Information)
@@ -925,7 +931,11 @@ herr:
                 Dim dt As DataTable = Nothing
                 If cDAL.EjecutaQuery("Select * from volBitacoraEnvio where fecha between  '" & cDAL.conviertefecha(New DateTime(f.Year, f.Month, f.Day, 0, 1, 0).AddDays(-c)) & "' and '" & cDAL.conviertefecha(New DateTime(f.Year, f.Month, f.Day, 23, 59, 59).AddDays(-c).AddSeconds(1)) & "'", dt) Then
                     If dt.Rows.Count = 0 Then
-                        cvController.GenerateFiles(New DateTime(f.Year, f.Month, f.Day, 23, 59, 59).AddDays(-c))
+                        Try
+                            cvController.GenerateFiles(New DateTime(f.Year, f.Month, f.Day, 23, 59, 59).AddDays(-c))
+                        Catch ex As Exception
+                            Utilities.ErrorHandler.WriteEventLog("Error al generar archivos pendientes: " & ex.ToString(), EventLogEntryType.Error)
+                        End Try
 
                     End If
                 End If

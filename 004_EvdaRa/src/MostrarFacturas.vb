@@ -26,7 +26,7 @@ Public Class MostrarFacturas
             End While
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         Finally
             If Respuesta IsNot Nothing Then Respuesta.Close()
             Conectar.Close()
@@ -53,7 +53,7 @@ Public Class MostrarFacturas
             End While
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         Finally
             If Respuesta IsNot Nothing Then Respuesta.Close()
             Conectar.Close()

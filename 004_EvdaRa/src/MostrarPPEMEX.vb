@@ -125,6 +125,7 @@ Public Class MostrarPPEMEX
         regipordefault = Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
         regValue = Convert.ToString(regipordefault.GetValue("clavepemex"))
         regValue1 = Convert.ToString(regipordefault.GetValue("pswwd"))
+        regipordefault.Close()
 
 
         If ecr = 0 Then
@@ -168,6 +169,7 @@ Public Class MostrarPPEMEX
                 Next
                 ecr = 3
             Catch ex As Exception
+                Utilities.ErrorHandler.WriteEventLog(ex.ToString, EventLogEntryType.Error)
                 UseWaitCursor = False
             End Try
         End If
@@ -193,11 +195,12 @@ Public Class MostrarPPEMEX
             regipordefault = Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
             regValue = Convert.ToString(regipordefault.GetValue("clavepemex"))
             regValue1 = Convert.ToString(regipordefault.GetValue("pswwd"))
+            regipordefault.Close()
             Try
-                If regValue <> "" And regValue1 <> "" AndAlso WebBrowser1.Url.Scheme = Uri.UriSchemeHttps Then
-                    WebBrowser1.Document.GetElementById("usuario").InnerText = regValue
-                    WebBrowser1.Document.GetElementById("contrasena").InnerText = regValue1
-                    WebBrowser1.Document.GetElementById("botonEntrar").InvokeMember("click")
+                If regValue <> "" And regValue1 <> "" AndAlso WebBrowser2.Url.Scheme = Uri.UriSchemeHttps Then
+                    WebBrowser2.Document.GetElementById("usuario").InnerText = regValue
+                    WebBrowser2.Document.GetElementById("contrasena").InnerText = regValue1
+                    WebBrowser2.Document.GetElementById("botonEntrar").InvokeMember("click")
                     ecr2 = 1
                     Exit Sub
                 End If
@@ -318,14 +321,14 @@ Public Class MostrarPPEMEX
         ' These column indices follow the declaration order of the DatosRemision properties,
         ' because the grid generates its columns from them. Reordering those properties changes
         ' which value each index reads.
-        descargaSeleccionada.Fecha = DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString
-        descargaSeleccionada.Folio = DataGridView1.Rows(e.RowIndex).Cells(1).Value.ToString
-        descargaSeleccionada.Producto = DataGridView1.Rows(e.RowIndex).Cells(2).Value.ToString
-        descargaSeleccionada.TipoRemision = DataGridView1.Rows(e.RowIndex).Cells(3).Value.ToString
-        descargaSeleccionada.Vehiculo = DataGridView1.Rows(e.RowIndex).Cells(4).Value.ToString
-        descargaSeleccionada.TAD = DataGridView1.Rows(e.RowIndex).Cells(5).Value.ToString
-        descargaSeleccionada.VolumenFacturado = DataGridView1.Rows(e.RowIndex).Cells(6).Value.ToString
-        descargaSeleccionada.Importe = DataGridView1.Rows(e.RowIndex).Cells(7).Value.ToString
+        descargaSeleccionada.Fecha = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(0).Value)
+        descargaSeleccionada.Folio = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(1).Value)
+        descargaSeleccionada.Producto = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(2).Value)
+        descargaSeleccionada.TipoRemision = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(3).Value)
+        descargaSeleccionada.Vehiculo = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(4).Value)
+        descargaSeleccionada.TAD = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(5).Value)
+        descargaSeleccionada.VolumenFacturado = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(6).Value)
+        descargaSeleccionada.Importe = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(7).Value)
         ' btnOK has DialogResult OK, so this closes the dialog with descargaSeleccionada set.
         btnOK.PerformClick()
     End Sub

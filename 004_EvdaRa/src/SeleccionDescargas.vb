@@ -133,6 +133,8 @@ Public Class SeleccionDescargas
             Catch ex As Exception
                 Utilities.ErrorHandler.WriteEventLog("fallo este query " & query, EventLogEntryType.Error)
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Finally
+                cn.Close()
             End Try
         End If
     End Sub

@@ -96,9 +96,10 @@ Public Class TanqueDetalles
             Dim gre As Graphics = Graphics.FromImage(TanquePictureBox.Image)
 
             gre.DrawImage(GUI.Resources.GetResource("_error"), 180, 190)
+            gre.Dispose()
 
 
-        Else
+        ElseIf tan.Alarms.Count = 0 Then
             FuncionesNormalesLabel.Visible = True
         End If
         i += 1

@@ -37,6 +37,7 @@ Public Class SocksClient
                 puedoSeguir = False
             End Try
         End While
+        m_client.Close()
     End Sub
 
     Private Function procesa(ByVal comando) As String

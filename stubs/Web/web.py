@@ -1,5 +1,6 @@
 # Stand-in for the outside web services (IEPS rates, receiving service of the volumetric files, the support site's posts) and for the SMTP server.
-"""HTTP: the proxy target of http_proxy=http://127.0.0.1:18080 (any host, routed by what is asked):
+"""HTTP: the proxy target of http_proxy=http://127.0.0.1:18080 (any host, routed by what is asked; an
+HTTPS request comes as CONNECT and is answered in TLS with the certificate web.sh makes, .run/web-cert.pem):
   GET  .../getIEPS.php   -> the rates JSON of data/ieps.txt
   GET  .../actualizador.exe -> the update installer's stand-in (actualizador.cs, built by web.sh)
   POST with a file field -> an upload of a volumetric file: checks user/password (data/portal.txt) and that
@@ -8,7 +9,7 @@
                             4 no XML in the zip, 5 XML not well-formed)
   POST without a file    -> stored as JSON under .run/web/posts/, answers "OK"
 SMTP on 127.0.0.1:2525: every mail is stored as a file under .run/mail/."""
-import cgi, io, json, os, socketserver, sys, threading, time, zipfile
+import cgi, io, json, os, socketserver, ssl, sys, threading, time, zipfile
 from xml.etree import ElementTree
 from http.server import BaseHTTPRequestHandler, ThreadingHTTPServer
 from urllib.parse import urlsplit
@@ -37,6 +38,16 @@ def datafile(name):
 
 
 class Web(BaseHTTPRequestHandler):
+    def do_CONNECT(self):
+        self.send_response(200, 'Connection established')
+        self.end_headers()
+        tls = ssl.SSLContext(ssl.PROTOCOL_TLS_SERVER)
+        tls.load_cert_chain(os.path.join(RUN, 'web-cert.pem'), os.path.join(RUN, 'web-key.pem'))
+        self.connection = tls.wrap_socket(self.connection, server_side=True)
+        self.rfile = self.connection.makefile('rb')
+        self.wfile = socketserver._SocketWriter(self.connection)
+        self.close_connection = False
+
     def answer(self, code, text, ctype='text/plain; charset=utf-8'):
         body = text.encode('utf-8')
         self.send_response(code)

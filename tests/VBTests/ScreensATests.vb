@@ -78,7 +78,7 @@ Public Class ScreensATests
         Assert.Equal("COM3", Abre(New Configuracion()).GetPort().PortName)
     End Sub
 
-    ''' <summary>Certificates that PS3.CVEnvio refuses (wrong key password): OK shows why, the settings are still saved.</summary>
+    ''' <summary>Certificates that PS3.CVEnvio refuses (wrong key password): OK shows why, saves nothing and the dialog stays open.</summary>
     <Fact>
     Public Sub ConfiguracionReportsRefusedCertificates()
         Dim f = Abre(New Configuracion())
@@ -87,7 +87,8 @@ Public Class ScreensATests
         f.txtClavePrivada.Text = "mala"
         f.VeederRootCheckBox.Checked = True
         Assert.StartsWith("Ocurrio un error al validar los certificados", Llama(f, "OKButton_Click").Single())
-        Assert.Equal("0", Consulta("SELECT protocolo FROM volOpciones"))
+        Assert.Equal("2", Consulta("SELECT protocolo FROM volOpciones"))
+        Assert.NotEqual(DialogResult.OK, f.DialogResult)
     End Sub
 
     <Fact>

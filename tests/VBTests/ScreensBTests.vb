@@ -128,7 +128,9 @@ Public Class ScreensBTests
     Public Sub DoubleClickOnAVolumeMarksTheDeliveryAsCaptured()
         Dim uno As Integer = Descarga(10000, Now)
         Dim f As SeleccionDescargas = Abre(New SeleccionDescargas())
+        Dim conexiones As Object = Sql("SELECT COUNT(*) FROM pg_stat_activity WHERE usename = 'ps2'")
         Llama(f, "RecepcionEnTanqueDataGridView_CellDoubleClick", f, New DataGridViewCellEventArgs(4, 0))
+        Assert.Equal(conexiones, Sql("SELECT COUNT(*) FROM pg_stat_activity WHERE usename = 'ps2'"))
         Assert.Equal("1|1.000|1", Sql("SELECT CONCAT_WS('|', Folio, VolumenPemex, TotalDocumentos) FROM RecepcionEnTanque WHERE FolioUnico = ?", uno))
         Assert.Equal(0, Control(Of DataGridView)(f, "RecepcionEnTanqueDataGridView").Rows.Count)
     End Sub
@@ -181,6 +183,9 @@ Public Class ScreensBTests
         Captura(f, "12", 0, "10000", "PIPA-7", "1", "")
         Assert.Equal({"Introduzca un folio de factura válido.", "Introduzca un folio de factura válido.", "Seleccione un tipo de documento.", "Introduzca un volumen documentado válido.",
                       "Introduzca un vehiculo.", "Introduzca un total de documentos válido.", "Introduzca un Importe."}, avisos)
+        ' An amount the database refuses: the error is shown and the form stays open with what was typed.
+        Captura(f, "12", 0, "10000", "PIPA-7", "1", "1000x")
+        Assert.Equal(8, avisos.Count)
         Assert.Equal(DBNull.Value, Sql("SELECT Folio FROM RecepcionEnTanque WHERE FolioUnico = ?", uno))
         Assert.True(f.Visible)
     End Sub
@@ -227,13 +232,14 @@ Public Class ScreensBTests
     <Fact>
     Public Sub FormBitacoraRegeneratesEachDayOfTheRange()
         Sql("INSERT INTO VolBitacoraEnvio (NombreArchivo, Fecha, Hora, Enviado) VALUES ('viejo.ZIP', ?, 0, 1)", New DateTime(2026, 3, 10, 23, 59, 59))
+        Sql("INSERT INTO VolBitacoraEnvio (NombreArchivo, Fecha, Hora, Enviado) VALUES ('siguiente.ZIP', ?, 0, 1)", New DateTime(2026, 3, 12, 0, 0, 30))
         Dim f As FormBitacora = Bitacora(New FormBitacora(New ControlVolumetricoFactory()))
         Llama(f, "RegenerarButton_Click")
         Espera(Function() Control(Of Button)(f, "RegenerarButton").Enabled AndAlso Columna(f, "VolBitacoraEnvioDataGridView", 2).Length = 2)
         Dim nombres As String() = Directory.GetFiles(reportes, "*.ZIP").Select(Function(a) Path.GetFileName(a)).OrderBy(Function(a) a).ToArray()
         Assert.Equal({"20260310", "20260311"}, nombres.Select(Function(a) a.Substring(38, 8)))
         Assert.Equal(nombres, Columna(f, "VolBitacoraEnvioDataGridView", 2).OrderBy(Function(a) a))
-        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM VolBitacoraEnvio WHERE NombreArchivo = 'viejo.ZIP' OR Enviado <> 0")))
+        Assert.Equal("siguiente.ZIP", Sql("SELECT STRING_AGG(NombreArchivo, ' ') FROM VolBitacoraEnvio WHERE NombreArchivo = 'viejo.ZIP' OR Enviado <> 0"))
     End Sub
 
     <Fact>
@@ -273,6 +279,18 @@ Public Class ScreensBTests
         Llama(f, "btnArchivoMensual_Click")
         Espera(Function() Control(Of Button)(f, "btnArchivoMensual").Enabled)
         Assert.EndsWith("20260310-20260311.ZIP", Directory.GetFiles(reportes, "CM*.ZIP").Single())
+        ' With the cross-thread check on, and on a form without controller, the worker leaves the form usable.
+        Windows.Forms.Control.CheckForIllegalCrossThreadCalls = True
+        Try
+            For Each b As FormBitacora In {Bitacora(New FormBitacora(New ControlVolumetricoFactory())), Bitacora(New FormBitacora())}
+                Llama(b, "btnArchivoMensual_Click")
+                Espera(Function() Control(Of Button)(b, "btnArchivoMensual").Enabled)
+                Assert.True(Control(Of Button)(b, "btnArchivoMensual").Enabled)
+                Assert.Equal(Cursors.Default, b.Cursor)
+            Next
+        Finally
+            Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
+        End Try
     End Sub
 
     <Fact>
@@ -333,5 +351,9 @@ Public Class ScreensBTests
         Dim m As MostrarPPEMEX = Abre(New MostrarPPEMEX())
         Assert.NotNull(m.ListaDatosRemision)
         Assert.False(Control(Of DataGridView)(m, "DataGridView1").RowHeadersVisible)
+        ' A document whose page lacked some labels is chosen with those values empty.
+        Control(Of DataGridView)(m, "DataGridView1").DataSource = New List(Of MostrarPPEMEX.DatosRemision) From {New MostrarPPEMEX.DatosRemision With {.Fecha = "10/03/2026", .Folio = "4401"}}
+        Llama(m, "DataGridView1_CellDoubleClick", m, New DataGridViewCellEventArgs(0, 0))
+        Assert.Equal({"10/03/2026", "4401", ""}, {m.descargaSeleccionada.Fecha, m.descargaSeleccionada.Folio, m.descargaSeleccionada.TAD})
     End Sub
 End Class

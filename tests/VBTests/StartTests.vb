@@ -70,6 +70,13 @@ Public Class StartTests
         Assert.Equal("02", campos(4))
         Assert.Equal(12500.5, CDbl(campos(10)))
         Assert.Equal("@", campos(11))
+
+        ' A client that ends its side reads the end of the stream: the server closed the session too.
+        Using cliente As New Net.Sockets.TcpClient("127.0.0.1", 1569)
+            cliente.Client.Shutdown(Net.Sockets.SocketShutdown.Send)
+            cliente.ReceiveTimeout = 5000
+            Assert.Equal(0, cliente.GetStream().Read(New Byte(9) {}, 0, 10))
+        End Using
     End Sub
 
     ''' <summary>The dataset's table adapters, as the forms use them, read and write through DSN PS2.</summary>
