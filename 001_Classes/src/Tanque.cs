@@ -471,6 +471,7 @@ namespace Classes
             // The format shows zero for zero or negative volumes; reading the volume also rebuilds
             // the frames before the next call.
             graphics.DrawString("Volumen: " + String.Format("{0:######,###.###;0;0}", this.VolumenDisponible), font, Brushes.DarkBlue, 5f, 188f);
+            font.Dispose();
             font = new Font("Arial", 11f, FontStyle.Bold);
             // Alarm overlay and percentage are drawn only for known tanks outside a delivery.
             if (!this.IsUnknown & !this.DeliveryInProgress)
@@ -492,6 +493,8 @@ namespace Classes
                 }
             }
             this.i = checked(this.i + 1);
+            font.Dispose();
+            graphics.Dispose();
             return bitmap;
         }
 

@@ -187,7 +187,7 @@ namespace Utilities
             pwData += "%echo Completed Successfully\r\n";
 
             string gpgOptions;
-            gpgOptions = "--homedir . --no-tty --status-fd=2 --no-secmem-warning --batch --gen-key genparam.txt";
+            gpgOptions = "--homedir . --no-tty --status-fd=2 --no-secmem-warning --batch --gen-key";
 
             string gpgExePath;
             gpgExePath = path + "gpg.exe";
@@ -223,6 +223,7 @@ namespace Utilities
 				_outputString = "";
 				_errorString = "Timed out after " + ProcessTimeOutMilliseconds + " milliseconds";
 				_processObject.Kill();
+				_processObject.WaitForExit();
 				if (thread1.IsAlive) 
                 {
 					thread1.Abort();
@@ -230,11 +231,12 @@ namespace Utilities
 			}
 			
 			_exitcode = _processObject.ExitCode;
+			_processObject.Dispose();
 			if (_exitcode != 0)
             {
 				if (String.CompareOrdinal(_errorString, "") == 0) 
                 {
-					_errorString = "GPGNET: [" + _processObject.ExitCode +  "]: Unknown error";
+					_errorString = "GPGNET: [" + _exitcode +  "]: Unknown error";
 				}
                 throw (new GnupgException(_errorString));
             }
@@ -302,7 +304,7 @@ namespace Utilities
 
                 case Commands.Export:
                     {
-                        options.Append("--armor --export keys@mail.example");
+                        options.Append("--armor --export keys@mail.example ");
                         break;
                     }
 
@@ -442,6 +444,7 @@ namespace Utilities
 				_outputString = "";
 				_errorString = "Timed out after " + ProcessTimeOutMilliseconds + " milliseconds";
 				_processObject.Kill();
+				_processObject.WaitForExit();
 				if (thread1.IsAlive) 
                 {
 					thread1.Abort();
@@ -453,6 +456,7 @@ namespace Utilities
 			}
 			
 			_exitcode = _processObject.ExitCode;
+			_processObject.Dispose();
 			if (_exitcode == 0)
             {
 					
@@ -462,7 +466,7 @@ namespace Utilities
             {
 				if (String.CompareOrdinal(_errorString, "") == 0) 
                 {
-					_errorString = "GPGNET: [" + _processObject.ExitCode +  "]: Unknown error";
+					_errorString = "GPGNET: [" + _exitcode +  "]: Unknown error";
 				}
                 throw (new GnupgException(_errorString));
             } 
@@ -489,15 +493,6 @@ namespace Utilities
 
             _processObject = Process.Start(startInfospecs);
 
-            if (_passphrase != null && (string.CompareOrdinal(_passphrase,"")!=0))
-            {
-                _processObject.StandardInput.WriteLine(_passphrase);
-                _processObject.StandardInput.Flush();
-            }
-
-            _processObject.StandardInput.WriteLine(inputText);
-            _processObject.StandardInput.Flush();
-            _processObject.StandardInput.Close();
             _outputString = "";
             _errorString = "";
             var ThreadDelegate1 = new ThreadStart(this.StandardOutputReader);
@@ -507,6 +502,16 @@ namespace Utilities
             var ThreadDelegate2 = new ThreadStart(this.StandardErrorReader);
             var thread2 = new Thread(ThreadDelegate2);
             thread2.Start();
+
+            if (_passphrase != null && (string.CompareOrdinal(_passphrase,"")!=0))
+            {
+                _processObject.StandardInput.WriteLine(_passphrase);
+                _processObject.StandardInput.Flush();
+            }
+
+            _processObject.StandardInput.WriteLine(inputText);
+            _processObject.StandardInput.Flush();
+            _processObject.StandardInput.Close();
 
             if ((_processObject.WaitForExit(ProcessTimeOutMilliseconds)))
             {
@@ -524,6 +529,7 @@ namespace Utilities
                 _outputString = "";
                 _errorString = "Timed out after " + ProcessTimeOutMilliseconds + " milliseconds";
                 _processObject.Kill();
+                _processObject.WaitForExit();
                 if (thread1.IsAlive) 
                 {
                     thread1.Abort();
@@ -535,6 +541,7 @@ namespace Utilities
             }
 
             _exitcode = _processObject.ExitCode;
+            _processObject.Dispose();
             if (_exitcode == 0)
             {
                 outputtext = _outputString;
@@ -543,7 +550,7 @@ namespace Utilities
             {
                 if (String.CompareOrdinal(_errorString, "") == 0) 
                 {
-                    _errorString = "GPGNET: [" + _processObject.ExitCode +  "]: Unknown error";
+                    _errorString = "GPGNET: [" + _exitcode +  "]: Unknown error";
                 }
                 throw (new GnupgException(_errorString));
             }
@@ -594,6 +601,7 @@ namespace Utilities
 				_outputString = "";
 				_errorString = "Timed out after " + ProcessTimeOutMilliseconds + " milliseconds";
 				_processObject.Kill();
+				_processObject.WaitForExit();
 				if (thread1.IsAlive) 
                 {
 					thread1.Abort();
@@ -605,6 +613,7 @@ namespace Utilities
 			}
 			
 			_exitcode = _processObject.ExitCode;
+			_processObject.Dispose();
 			if (_exitcode == 0)
             {
 				outputtext = _outputString;
@@ -613,7 +622,7 @@ namespace Utilities
             {
 				if (String.CompareOrdinal(_errorString, "") == 0) 
                 {
-					_errorString = "GPGNET: [" + _processObject.ExitCode +  "]: Unknown error";
+					_errorString = "GPGNET: [" + _exitcode +  "]: Unknown error";
 				}
                 throw (new GnupgException(_errorString));
             } 
@@ -663,6 +672,7 @@ namespace Utilities
                 _outputString = "";
                 _errorString = "Timed out after " + ProcessTimeOutMilliseconds + " milliseconds";
                 _processObject.Kill();
+                _processObject.WaitForExit();
                 if (thread1.IsAlive) 
                 {
                     thread1.Abort();
@@ -674,6 +684,7 @@ namespace Utilities
             }
 
             _exitcode = _processObject.ExitCode;
+            _processObject.Dispose();
             if (_exitcode == 0)
             {
                 
@@ -683,7 +694,7 @@ namespace Utilities
             {
                 if (String.CompareOrdinal(_errorString, "") == 0) 
                 {
-                    _errorString = "GPGNET: [" + _processObject.ExitCode +  "]: Unknown error";
+                    _errorString = "GPGNET: [" + _exitcode +  "]: Unknown error";
                 }
                 throw (new GnupgException(_errorString));
             }
@@ -726,6 +737,7 @@ namespace Utilities
                 _outputString = "";
                 _errorString = "Timed out after " + ProcessTimeOutMilliseconds + " milliseconds";
                 _processObject.Kill();
+                _processObject.WaitForExit();
                 if (thread2.IsAlive) 
                 {
                     thread2.Abort();
@@ -733,11 +745,12 @@ namespace Utilities
             }
 
             _exitcode = _processObject.ExitCode;
+            _processObject.Dispose();
             if (_exitcode != 0)
             {
                 if (String.CompareOrdinal(_errorString, "") == 0) 
                 {
-                    _errorString = "GPGNET: [" + _processObject.ExitCode +  "]: Unknown error";
+                    _errorString = "GPGNET: [" + _exitcode +  "]: Unknown error";
                 }
                 throw (new GnupgException(_errorString));
             }

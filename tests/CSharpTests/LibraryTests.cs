@@ -1,6 +1,8 @@
 using System;
 using System.Diagnostics;
 using System.IO;
+using System.Linq;
+using System.Threading.Tasks;
 using Utilities;
 using Xunit;
 
@@ -113,6 +115,42 @@ namespace CSharpTests
             string output = null;
             var error = Assert.Throws<GnupgException>(() => gpg.ExecuteCommand(gpgPath, "text", ref output));
             Assert.Contains("recipient", error.Message);
+        }
+
+        [Fact]
+        public void GenerateInitialKeysMakesTheStationKey()
+        {
+            // "<path>gpg.exe" runs with its home in the folder path.
+            var dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"));
+            Directory.CreateDirectory(dir);
+            Process.Start(new ProcessStartInfo("ln", "-s \"" + Path.Combine(gpgPath, "gpg.exe") + "\" gpg.exe") { WorkingDirectory = dir, UseShellExecute = false }).WaitForExit();
+            new GnuPG().GenerateInitialKeys(dir + "/");
+            Assert.Contains("keys@mail.example", Gpg(dir, "--list-keys"));
+        }
+
+        [Fact]
+        public void DecryptsHundredsOfKilobytes()
+        {
+            var home = NewHome();
+            Gpg(home, "--passphrase \"\" --quick-gen-key cv@station.example default default never");
+            var input = Path.Combine(home, "cv.txt");
+            string text = string.Concat(Enumerable.Range(0, 10000).Select(n => Guid.NewGuid().ToString("N")));
+            File.WriteAllText(input, text);
+            Gpg(home, "--armor --compress-algo none --recipient cv@station.example --output \"" + input + ".asc\" --encrypt \"" + input + "\"");
+            string output = null;
+            var run = Task.Run(() => new GnuPG { Command = Commands.Decrypt }.ExecuteCommand(gpgPath, File.ReadAllText(input + ".asc"), ref output));
+            Assert.True(run.Wait(30000));
+            Assert.Equal(text, output);
+        }
+
+        [Fact]
+        public void ExportWithVerboseExportsTheStationKey()
+        {
+            var home = NewHome();
+            Gpg(home, "--passphrase \"\" --quick-gen-key keys@mail.example default default never");
+            string output = null;
+            new GnuPG { Command = Commands.Export, Verbose = VerboseLevel.Verbose }.Export(gpgPath, ref output);
+            Assert.Contains("BEGIN PGP PUBLIC KEY BLOCK", output);
         }
     }
 }

@@ -1,5 +1,7 @@
 using System.Diagnostics;
+using System.Globalization;
 using System.IO;
+using System.Threading;
 using XMLtoPDF;
 using Xunit;
 
@@ -49,6 +51,25 @@ namespace CSharpTests
             // Tanks and dispensers start on a new page.
             foreach (string s in new[] { "Datos TQS:", "Estado", "39000", "Datos DIS:", "34006" })
                 Assert.Contains(s, pages[1]);
+        }
+
+        [Fact]
+        public void AmountsWithADotAddUpInACommaCulture()
+        {
+            var culture = Thread.CurrentThread.CurrentCulture;
+            Thread.CurrentThread.CurrentCulture = new CultureInfo("es-ES");
+            try
+            {
+                string text = PdfText(Ns, "<VTA numTotalRegistrosDetalle=\"2\">" +
+                    "<VTACabecera numeroTotalRegistrosDetalle=\"1\" numeroDispensario=\"1\" identificadorManguera=\"1\" claveProductoPEMEX=\"32011\" sumatoriaVolumenDespachado=\"100.5\" sumatoriaVentas=\"1500\"/>" +
+                    "<VTACabecera numeroTotalRegistrosDetalle=\"1\" numeroDispensario=\"1\" identificadorManguera=\"2\" claveProductoPEMEX=\"32011\" sumatoriaVolumenDespachado=\"49.5\" sumatoriaVentas=\"750\"/>" +
+                    "</VTA>");
+                Assert.Contains("Total Vol. Despachado 32011: 150 lts.", text);
+            }
+            finally
+            {
+                Thread.CurrentThread.CurrentCulture = culture;
+            }
         }
 
         [Fact]

@@ -58,34 +58,35 @@ namespace Utilerias
 
                 string DieQuery = "UPDATE Productos SET IEPS = ? WHERE ClavePEMEX = '34006'";
 
-                OdbcConnection Conn = new OdbcConnection("Dsn=PS2;uid=ps2");
+                using (OdbcConnection Conn = new OdbcConnection("Dsn=PS2;uid=ps2"))
+                {
+                    OdbcCommand MagCmd = new OdbcCommand(MagQuery, Conn);
+                    MagCmd.Parameters.AddWithValue("@ieps", ObjIEPSLeido.magna);
 
-                OdbcCommand MagCmd = new OdbcCommand(MagQuery, Conn);
-                MagCmd.Parameters.AddWithValue("@ieps", ObjIEPSLeido.magna);
+                    OdbcCommand PremCmd = new OdbcCommand(PremQuery, Conn);
+                    PremCmd.Parameters.AddWithValue("@ieps", ObjIEPSLeido.premium);
 
-                OdbcCommand PremCmd = new OdbcCommand(PremQuery, Conn);
-                PremCmd.Parameters.AddWithValue("@ieps", ObjIEPSLeido.premium);
+                    OdbcCommand DieCmd = new OdbcCommand(DieQuery, Conn);
+                    DieCmd.Parameters.AddWithValue("@ieps", ObjIEPSLeido.diesel);
 
-                OdbcCommand DieCmd = new OdbcCommand(DieQuery, Conn);
-                DieCmd.Parameters.AddWithValue("@ieps", ObjIEPSLeido.diesel);
+                    // The connection opens only after all three commands are built, and the updates
+                    // run one by one with no transaction.
+                    Conn.Open();
 
-                // The connection opens only after all three commands are built, and the updates
-                // run one by one with no transaction.
-                Conn.Open();
+                    MagCmd.ExecuteNonQuery();
 
-                MagCmd.ExecuteNonQuery();
+                    PremCmd.ExecuteNonQuery();
 
-                PremCmd.ExecuteNonQuery();
+                    DieCmd.ExecuteNonQuery();
 
-                DieCmd.ExecuteNonQuery();
-
-                Conn.Close();
+                    Conn.Close();
+                }
             }
             catch (Exception e)
             {
                 Utilities.ErrorHandler.WriteEventLog(
                     "Error al tratar de actualizar los IEPS: " +
-                    e.Message, System.Diagnostics.EventLogEntryType.Information);
+                    e.Message, System.Diagnostics.EventLogEntryType.Error);
             }
         }
     }

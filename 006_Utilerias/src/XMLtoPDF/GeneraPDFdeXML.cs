@@ -3,6 +3,7 @@ using System.Linq;
 using System.Xml.XPath;
 using System.Xml;
 using System.IO;
+using System.Globalization;
 
 using iTextSharp.text;
 using iTextSharp.text.pdf;
@@ -309,15 +310,15 @@ namespace XMLtoPDF
                         // left out of the totals.
                         if (claveName == "32011")
                         {
-                            sumVenta32011 = sumVenta32011 + Convert.ToDouble(navNodoCV.Value);
+                            sumVenta32011 = sumVenta32011 + Convert.ToDouble(navNodoCV.Value, CultureInfo.InvariantCulture);
                         }
                         else if (claveName == "32012")
                         {
-                            sumVenta32012 = sumVenta32012 + Convert.ToDouble(navNodoCV.Value);
+                            sumVenta32012 = sumVenta32012 + Convert.ToDouble(navNodoCV.Value, CultureInfo.InvariantCulture);
                         }
                         else if (claveName == "34006")
                         {
-                            sumVenta34006 = sumVenta34006 + Convert.ToDouble(navNodoCV.Value);
+                            sumVenta34006 = sumVenta34006 + Convert.ToDouble(navNodoCV.Value, CultureInfo.InvariantCulture);
                         }
                     }
 
@@ -325,15 +326,15 @@ namespace XMLtoPDF
                     {
                         if (claveName == "32011")
                         {
-                            totVenta32011 = totVenta32011 + Convert.ToDouble(navNodoCV.Value);
+                            totVenta32011 = totVenta32011 + Convert.ToDouble(navNodoCV.Value, CultureInfo.InvariantCulture);
                         }
                         else if (claveName == "32012")
                         {
-                            totVenta32012 = totVenta32012 + Convert.ToDouble(navNodoCV.Value);
+                            totVenta32012 = totVenta32012 + Convert.ToDouble(navNodoCV.Value, CultureInfo.InvariantCulture);
                         }
                         else if (claveName == "34006")
                         {
-                            totVenta34006 = totVenta34006 + Convert.ToDouble(navNodoCV.Value);
+                            totVenta34006 = totVenta34006 + Convert.ToDouble(navNodoCV.Value, CultureInfo.InvariantCulture);
                         }
                     }
                 }
