@@ -20,8 +20,8 @@ Public Class Incon
     Const ETX As Char = Chr(3)
     Dim response As String
     ''' <summary>
-    ''' Set only by Serial_DataReceived once ETX has arrived, and cleared after every command so the
-    ''' next one starts from an empty buffer.
+    ''' Set only by Serial_DataReceived once ETX has arrived, and cleared before and after every
+    ''' command so the next one starts from an empty buffer.
     ''' </summary>
     Dim bufferIsReady As Boolean
     Dim _isAlive As Boolean
@@ -53,8 +53,8 @@ Public Class Incon
 
 #Region "Funciones Públicas"
     ''' <summary>
-    ''' Returns False only when an exception reaches the Catch; if the reply times out, it still
-    ''' returns True.
+    ''' Returns False when the gauge does not answer (as after a failed write) or an exception
+    ''' reaches the Catch.
     ''' </summary>
     Public Function ClearDeliveryReports() As Boolean Implements IProtocol.ClearDeliveryReports
         Try
@@ -69,9 +69,10 @@ Public Class Incon
             bufferIsReady = False
             Return False
         End Try
+        Dim respondio As Boolean = bufferIsReady
         response = ""
         bufferIsReady = False
-        Return True
+        Return respondio
     End Function
     ''' <summary>
     ''' The tank number is not used; this sends the same command as the overload without arguments.
@@ -315,6 +316,13 @@ Public Class Incon
 
     Private Sub SendCommand(ByVal command As String)
         Try
+            ' What is left of an earlier command, such as a reply that came after its timeout, is
+            ' dropped so that it is not taken for this command's reply.
+            SyncLock Serial
+                If Serial.IsOpen Then Serial.DiscardInBuffer()
+                response = ""
+                bufferIsReady = False
+            End SyncLock
             If Not Serial.IsOpen Then
                 Serial.Open()
                 ErrorHandler.WriteEventLog("Opening port at " & Serial.BaudRate & "," & Serial.DataBits & "," & CInt(Serial.Parity) & "," & CInt(Serial.StopBits), EventLogEntryType.Information)
@@ -336,13 +344,16 @@ Public Class Incon
 
 #Region "Eventos"
     Private Sub Serial_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles Serial.DataReceived
-        response += Serial.ReadExisting
-        ' ETX at position 0 does not mark the reply complete.
-        If response.IndexOf(ETX) > 0 Then
-            bufferIsReady = True
-        Else
-            bufferIsReady = False
-        End If
+        ' SendCommand takes the same lock to clear response and bufferIsReady.
+        SyncLock Serial
+            response += Serial.ReadExisting
+            ' ETX at position 0 does not mark the reply complete.
+            If response.IndexOf(ETX) > 0 Then
+                bufferIsReady = True
+            Else
+                bufferIsReady = False
+            End If
+        End SyncLock
     End Sub
 
 #End Region
@@ -360,7 +371,7 @@ Public Class Incon
             If Serial.IsOpen AndAlso Serial.BytesToRead > 0 Then Serial_DataReceived(Serial, Nothing)
         Loop
 
-        If count >= timeout Then
+        If Not bufferIsReady Then
             ErrorHandler.WriteEventLog("Occured a Time out operation in querying the CMT. " & currentCommand, EventLogEntryType.Warning)
             ' On a timeout, callers parse an empty string and fall into their own default or Catch
             ' paths.

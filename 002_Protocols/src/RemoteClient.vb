@@ -52,10 +52,13 @@ Public Class RemoteClient
                     ' A reply is complete only when the last character received is "@". Respuesta
                     ' keeps that "@", and data without it keeps building up in m_Buffer.
                     If m_Buffer.Substring(m_Buffer.Length - 1, 1) = "@" Then
-                        BufferIsReady = True
                         Respuesta = m_Buffer
+                        BufferIsReady = True
                         m_Buffer = ""
                     End If
+                Else
+                    ' The server closed the connection: nothing more will come.
+                    Seguimos = False
                 End If
             Catch ex As Exception
                 ' Any read error ends the thread. After that, MandaMensaje waits for the full
@@ -91,7 +94,7 @@ Public Class RemoteClient
             count += 1
             Thread.Sleep(100)
         Loop
-        If count >= timeout Then
+        If Not BufferIsReady Then
             ErrorHandler.WriteEventLog("Occured a Time out operation in querying Inv Report TCP. ", EventLogEntryType.Warning)
             Respuesta = ""
         End If

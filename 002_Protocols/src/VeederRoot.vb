@@ -35,6 +35,13 @@ Public Class VeederRoot
     Private Sub SendCommand(ByVal command As String)
 
         Try
+            ' What is left of an earlier command, a reply that came after its timeout or the rest of
+            ' one that failed to parse, is dropped so that it is not taken for this command's reply.
+            SyncLock Serial
+                If Serial.IsOpen Then Serial.DiscardInBuffer()
+                response = ""
+                bufferIsReady = False
+            End SyncLock
             ' The port is opened on the first command, and again after Close.
             If Not Serial.IsOpen Then
                 Serial.Open()
@@ -63,25 +70,28 @@ Public Class VeederRoot
     Dim ultimoComando As String
     ''' <summary>
     ''' SerialPort raises this on its own thread while the calling method waits in WaitForResponse.
-    ''' The two threads share response and bufferIsReady.
+    ''' The two threads share response and bufferIsReady, under a lock on Serial that SendCommand
+    ''' also takes to clear them.
     ''' </summary>
     Private Sub Serial_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles Serial.DataReceived
         Dim objReg As New Registry("Software\VB and VBA Program Settings\PS2\Ini")
 
-        response &= Serial.ReadExisting()
+        SyncLock Serial
+            response &= Serial.ReadExisting()
 
-        ' A reply counts as complete only once ETX appears after the first character. Chunks that
-        ' arrive earlier are appended to response, so callers must clear it after each command or
-        ' the next reply is glued onto this one.
-        If response.IndexOf(ETX) > 0 Then
-            bufferIsReady = True
-            ' Raw replies are logged only when the registry value debugteltan is "si". It is
-            ' checked each time a complete reply arrives, so logging can be toggled without
-            ' restarting.
-            If objReg.GetKeyValue("debugteltan") = "si" Then GrabaLog(response, ultimoComando)
-        Else
-            bufferIsReady = False
-        End If
+            ' A reply counts as complete only once ETX appears after the first character. Chunks
+            ' that arrive earlier are appended to response, which SendCommand clears before each
+            ' command so that the next reply is not glued onto this one.
+            If response.IndexOf(ETX) > 0 Then
+                bufferIsReady = True
+                ' Raw replies are logged only when the registry value debugteltan is "si". It is
+                ' checked each time a complete reply arrives, so logging can be toggled without
+                ' restarting.
+                If objReg.GetKeyValue("debugteltan") = "si" Then GrabaLog(response, ultimoComando)
+            Else
+                bufferIsReady = False
+            End If
+        End SyncLock
     End Sub
 
     Public Function GetProductLabel(ByVal numeroTanque As String) As String Implements IProtocol.GetProductLabel
@@ -210,7 +220,6 @@ Public Class VeederRoot
         SendCommand(command)
         currentCommand = command
         WaitForResponse()
-        Dim numeroTanque As Integer = 0
 
         ' Unlike the single-tank overload, parse errors here are not caught inside this method.
         If response.Length > 17 Then
@@ -222,10 +231,8 @@ Public Class VeederRoot
                 ' chars.
                 While Not response.Substring(0, 1).Equals("&")
                     actualReport = New Classes.Tanque()
-                    ' Tank numbers are assigned 1, 2, 3 by position in the reply. The 2-char tank
-                    ' field is skipped, not read.
-                    numeroTanque += 1
-                    actualReport.Numero = numeroTanque
+                    ' Each record starts with its own 2-char tank number.
+                    actualReport.Numero = response.Substring(0, 2)
                     response = response.Substring(2)
                     actualReport.ProductCode = response.Substring(0, 1)
                     response = response.Substring(1)
@@ -536,9 +543,9 @@ Public Class VeederRoot
                     ElseIf response.Substring(0, 4).Equals("0005") Then
                         sensor.WaterAlarm = True
                     ElseIf response.Substring(0, 4).Equals("0006") Then
-                        sensor.HighLiquidAlarm = True
+                        sensor.WaterOutAlarm = True
                     ElseIf response.Substring(0, 4).Equals("0007") Then
-                        sensor.LowLiquidAlarm = True
+                        sensor.HighLiquidAlarm = True
                     ElseIf response.Substring(0, 4).Equals("0008") Then
                         sensor.LowLiquidAlarm = True
                     ElseIf response.Substring(0, 4).Equals("0009") Then
@@ -610,7 +617,7 @@ Public Class VeederRoot
         End While
 
         ' A timeout marks the console unreachable until the next successful write.
-        If numberOfTimes >= timeout Then
+        If bufferIsReady = False Then
             ErrorHandler.WriteEventLog("Occured a Time out operation in querying the CMT. " & currentCommand, EventLogEntryType.Warning)
             response = ""
             _isAlive = False
@@ -639,7 +646,7 @@ Public Class VeederRoot
             ' The counter belongs to the instance and restarts at 1 whenever a new VeederRoot is
             ' created.
             SecReader = SecReader + 1
-            txtTexto = "><" & Trim(SecReader) & "><" & Format(Now(), "MMDD hh:mm:ss") & "><" & Com & "><" & txtTexto & vbCrLf
+            txtTexto = "><" & Trim(SecReader) & "><" & Format(Now(), "MMdd HH:mm:ss") & "><" & Com & "><" & txtTexto & vbCrLf
             Dim oWrite As IO.StreamWriter
             oWrite = New IO.StreamWriter("\LogRalsavik.log", True)
             oWrite.WriteLine(txtTexto)

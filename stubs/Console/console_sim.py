@@ -21,7 +21,8 @@ Incon (SOH + digits + chr(25)); the parser of 100/10n keeps letters and digits o
   15n delivery       SOH 15 TT ddd, then for the last delivery of tank n: MMddHHmm start, 000000 start volume,
                      start temp (5 chars), MMddHHmm end, end volume, end temp; && CCCC ETX
   16x clear          clears every delivery, SOH 16x && CCCC ETX
-A data file with "silent": true makes a console that reads every command and never answers.
+A data file with "silent": true makes a console that reads every command and never answers; "late" {command:
+seconds} answers those commands that late, "cut" {command: length} cuts their replies to that length (ETX still ends them).
 Usage: console_sim.py DATAFILE [PIDFILE]"""
 import json, os, select, struct, sys, time
 from datetime import datetime
@@ -162,6 +163,9 @@ def main():
                 log('%r -> (silent)' % command)
                 continue
             reply = answer(data, command)
+            time.sleep(data.get('late', {}).get(command, 0))
+            if command in data.get('cut', {}):
+                reply = reply[:data['cut'][command]] + ETX
             log('%r -> %r' % (command, reply))
             os.write(1, reply.encode('latin-1'))
         if SOH not in buf:

@@ -4,8 +4,9 @@ Imports Protocols
 
 ''' <summary>
 ''' Starts the tank console simulator for these tests alone (stubs/Console/console.sh, data console-data.json, link
-''' .run/vbtests-console/COM1) and a silent one (console-silent.json, .run/vbtests-silent/COM1). Mono opens a pty only
-''' with LD_PRELOAD=.run/ptyshim.so, which console.sh builds.
+''' .run/vbtests-console/COM1), a silent one (console-silent.json, .run/vbtests-silent/COM1) and one that answers late or
+''' cuts a reply short (console-flaky.json, .run/vbtests-flaky/COM1). Mono opens a pty only with LD_PRELOAD=.run/ptyshim.so,
+''' which console.sh builds.
 ''' </summary>
 Public Class ConsoleFixture
     Implements IDisposable
@@ -16,6 +17,7 @@ Public Class ConsoleFixture
             Root = IO.Path.GetDirectoryName(Root.TrimEnd("/"c))
         Loop
         Sim("start", "vbtests-silent", "console-silent.json")
+        Sim("start", "vbtests-flaky", "console-flaky.json")
         Sim("start")
     End Sub
 
@@ -29,6 +31,7 @@ Public Class ConsoleFixture
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Sim("stop", "vbtests-silent")
+        Sim("stop", "vbtests-flaky")
         Sim("stop")
     End Sub
 End Class
@@ -131,6 +134,42 @@ Public Class ProtocolTests
     End Sub
 
     <Fact>
+    Public Sub VeederRootReplyAfterItsTimeoutIsNotTakenForTheNextCommand()
+        Dim vr As New VeederRoot(sim.Port("vbtests-flaky"))
+        Try
+            Assert.Equal("Unknown", vr.GetProductLabel("01")) ' the console answers 11 s later
+            Threading.Thread.Sleep(2000)
+            Dim t = vr.InventoryReport("01")
+            Assert.Equal("01", t.Numero)
+            Assert.Equal(15234.5, t.VolumenDisponible)
+        Finally
+            CType(vr, IProtocol).Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub VeederRootCommandAfterACutShortInventoryGetsItsOwnReply()
+        Dim vr As New VeederRoot(sim.Port("vbtests-flaky"))
+        ' The parse error of the cut reply still reaches the caller.
+        Assert.ThrowsAny(Of ArgumentException)(Function() Ask(vr, Function() vr.InventoryReport()))
+        Assert.Equal(15234.5, Ask(vr, Function() vr.InventoryReport("01")).VolumenDisponible)
+    End Sub
+
+    <Fact>
+    Public Sub InconReplyAfterItsTimeoutIsNotTakenForTheNextCommand()
+        Dim inc As New Incon(sim.Port("vbtests-flaky"))
+        Try
+            Assert.Null(inc.DeliveryReport("1").TankNumber) ' the console answers 11 s later
+            Threading.Thread.Sleep(2000)
+            Dim tanks = inc.InventoryReport()
+            Assert.Equal({"01"}, tanks.Select(Function(t) t.Numero))
+            Assert.Equal(15234.0, tanks(0).VolumenDisponible)
+        Finally
+            inc.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub InconInventoryOfAllTanks()
         Dim inc As New Incon(sim.Port())
         Dim tanks = Ask(inc, Function() inc.InventoryReport())
@@ -180,5 +219,20 @@ Public Class ProtocolTests
         Dim inc As New Incon(sim.Port("vbtests-none"))
         Assert.Empty(Ask(inc, Function() inc.InventoryReport()))
         Assert.False(inc.IsAlive)
+    End Sub
+
+    <Fact>
+    Public Sub RemoteClientStopsReadingWhenTheServerCloses()
+        Dim server As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        server.Start()
+        Dim rc As New RemoteClient("127.0.0.1", CType(server.LocalEndpoint, Net.IPEndPoint).Port)
+        server.AcceptTcpClient().Close()
+        server.Stop()
+        Threading.Thread.Sleep(500)
+        ' A reader that kept reading the closed connection would use about a second of CPU here.
+        Dim cpu = Process.GetCurrentProcess().TotalProcessorTime
+        Threading.Thread.Sleep(1000)
+        Assert.InRange((Process.GetCurrentProcess().TotalProcessorTime - cpu).TotalMilliseconds, 0, 500)
+        GC.KeepAlive(rc)
     End Sub
 End Class
