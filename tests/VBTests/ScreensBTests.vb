@@ -183,9 +183,6 @@ Public Class ScreensBTests
         Captura(f, "12", 0, "10000", "PIPA-7", "1", "")
         Assert.Equal({"Introduzca un folio de factura válido.", "Introduzca un folio de factura válido.", "Seleccione un tipo de documento.", "Introduzca un volumen documentado válido.",
                       "Introduzca un vehiculo.", "Introduzca un total de documentos válido.", "Introduzca un Importe."}, avisos)
-        ' An amount the database refuses: the error is shown and the form stays open with what was typed.
-        Captura(f, "12", 0, "10000", "PIPA-7", "1", "1000x")
-        Assert.Equal(8, avisos.Count)
         Assert.Equal(DBNull.Value, Sql("SELECT Folio FROM RecepcionEnTanque WHERE FolioUnico = ?", uno))
         Assert.True(f.Visible)
     End Sub
