@@ -41,9 +41,7 @@ class Web(BaseHTTPRequestHandler):
     def do_CONNECT(self):
         self.send_response(200, 'Connection established')
         self.end_headers()
-        tls = ssl.SSLContext(ssl.PROTOCOL_TLS_SERVER)
-        tls.load_cert_chain(os.path.join(RUN, 'web-cert.pem'), os.path.join(RUN, 'web-key.pem'))
-        self.connection = tls.wrap_socket(self.connection, server_side=True)
+        self.connection = TLS.wrap_socket(self.connection, server_side=True)
         self.rfile = self.connection.makefile('rb')
         self.wfile = socketserver._SocketWriter(self.connection)
         self.close_connection = False
@@ -151,6 +149,8 @@ class SmtpServer(socketserver.ThreadingTCPServer):
 
 if __name__ == '__main__':
     ThreadingHTTPServer.allow_reuse_address = True
+    TLS = ssl.SSLContext(ssl.PROTOCOL_TLS_SERVER)
+    TLS.load_cert_chain(os.path.join(RUN, 'web-cert.pem'), os.path.join(RUN, 'web-key.pem'))
     web = ThreadingHTTPServer(('127.0.0.1', 18080), Web)
     smtp = SmtpServer(('127.0.0.1', 2525), Smtp)
     threading.Thread(target=smtp.serve_forever, daemon=True).start()
