@@ -137,8 +137,11 @@ Public Class Incon
                     d.Deliveries = 1
 
                     ' The reply carries MMddHHmm with no year, so the current year is put in front
-                    ' of it.
-                    Dim Fecha As DateTime = DateTime.ParseExact(Now.Year & response.Substring(0, 8), "yyyyMMddHHmm", Nothing)
+                    ' of it, or the year before where that date does not exist or is more than a day
+                    ' ahead (a late-December delivery read in January, 29 February read the year
+                    ' after); the day leaves room for a console clock that runs ahead.
+                    Dim Fecha As DateTime
+                    If Not DateTime.TryParseExact(Now.Year & response.Substring(0, 8), "yyyyMMddHHmm", Nothing, Globalization.DateTimeStyles.None, Fecha) OrElse Fecha > Now.AddDays(1) Then Fecha = DateTime.ParseExact(Now.Year - 1 & response.Substring(0, 8), "yyyyMMddHHmm", Nothing)
                     response = response.Substring(8)
                     ' Each start or end record has fixed widths: 8 for the date, 6 for the volume
                     ' and 5 for the temperature, 19 characters in all.
@@ -152,7 +155,7 @@ Public Class Incon
                     d.StartingVolumen = Vol
                     d.StartingTemp = Temp
 
-                    Fecha = DateTime.ParseExact(Now.Year & response.Substring(0, 8), "yyyyMMddHHmm", Nothing)
+                    If Not DateTime.TryParseExact(Now.Year & response.Substring(0, 8), "yyyyMMddHHmm", Nothing, Globalization.DateTimeStyles.None, Fecha) OrElse Fecha > Now.AddDays(1) Then Fecha = DateTime.ParseExact(Now.Year - 1 & response.Substring(0, 8), "yyyyMMddHHmm", Nothing)
                     response = response.Substring(8)
                     Vol = Val(response.Substring(0, 6))
                     response = response.Substring(6)

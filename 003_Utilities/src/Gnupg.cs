@@ -420,6 +420,8 @@ namespace Utilities
                 Microsoft.VisualBasic.Interaction.MsgBox("No se encuentra gpg " , Microsoft.VisualBasic.MsgBoxStyle.Critical);
                 return false;
             }
+			// Nothing is written to gpg: a question it asks (such as overwriting the output) gets its default answer.
+			_processObject.StandardInput.Close();
 	
 			var ThreadDelegate1 = new ThreadStart(this.StandardOutputReader);
 			var thread1 = new Thread(ThreadDelegate1);

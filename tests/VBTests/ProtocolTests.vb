@@ -190,8 +190,9 @@ Public Class ProtocolTests
     Public Sub InconDeliveryOfOneTankIsItsLastDelivery()
         Dim inc As New Incon(sim.Port())
         Dim d = Ask(inc, Function() inc.DeliveryReport("02"))
-        ' The console sends no year: the current one is put in front.
-        Assert.Equal({New Date(Now.Year, 12, 14, 23, 50, 0), New Date(Now.Year, 12, 15, 0, 20, 0)}, {d.StartingTime, d.EndingTime})
+        ' The console sends no year: the current one is put in front, or the one before for a date more than a day ahead.
+        Dim anio As Integer = If(New Date(Now.Year, 12, 14, 23, 50, 0) > Now.AddDays(1), Now.Year - 1, Now.Year)
+        Assert.Equal({New Date(anio, 12, 14, 23, 50, 0), New Date(anio, 12, 15, 0, 20, 0)}, {d.StartingTime, d.EndingTime})
         Assert.Equal({6000, 22.6, 8150, 22.9}, {d.StartingVolumen, d.StartingTemp, d.EndingVolumen, d.EndingTemp})
     End Sub
 

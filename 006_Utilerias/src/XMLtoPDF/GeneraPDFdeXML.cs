@@ -31,7 +31,9 @@ namespace XMLtoPDF
             Document document = new Document(PageSize.LETTER);
 
             // The writer must be attached before Open. Content added before Open is not written.
-            PdfWriter.GetInstance(document, new FileStream(pdfFile, FileMode.Create));
+            // The file is released when this method ends, also when building the report throws.
+            using FileStream pdfStream = new FileStream(pdfFile, FileMode.Create);
+            PdfWriter.GetInstance(document, pdfStream);
 
             //fuentes
             Font FNormal = new Font(Font.FontFamily.HELVETICA, 8, Font.NORMAL, BaseColor.BLACK);
