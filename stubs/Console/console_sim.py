@@ -1,7 +1,7 @@
 # Stands in for the station's tank gauge console (the device on the serial port), answering VeederRoot and Incon.
 """Reads commands on stdin (socat joins stdin/stdout to the pty linked as COM1) and answers from a data file
 (console-data.json: tanks, deliveries, alarms per tank, sensors). Each reply is framed SOH ... "&&" checksum ETX
-and laid out the way 002_Protocols' parsers read it.
+and laid out the way Protocols' parsers read it.
 
 VeederRoot (SOH + 4-char code + 2-char tank, "00" for all, no terminator):
   i201TT inventory   SOH i201TT yyMMddHHmm {TT p ssss 07 volume tc_volume ullage height water_height
