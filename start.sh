@@ -4,11 +4,11 @@
 # under Mono (under xvfb-run where there is no display). Stops what it started when the program ends.
 cd "$(dirname "$0")"
 source scripts/env.sh
-[ -f 004_EvdaRa/src/bin/Debug/EvdaRa.exe ] || dotnet build EvdaRa.sln -nologo -v q || exit 1
+[ -f EvdaRa/bin/Debug/EvdaRa.exe ] || dotnet build EvdaRa.sln -nologo -v q || exit 1
 seed_registry
 trap '"$ROOT/scripts/services.sh" stop' EXIT
 scripts/services.sh start || exit 1
 cd .run/station
 xvfb=""
 [ -z "$DISPLAY" ] && xvfb="xvfb-run -a"
-LD_PRELOAD="$ROOT/.run/ptyshim.so" $xvfb mono "$ROOT/004_EvdaRa/src/bin/Debug/EvdaRa.exe"
+LD_PRELOAD="$ROOT/.run/ptyshim.so" $xvfb mono "$ROOT/EvdaRa/bin/Debug/EvdaRa.exe"
