@@ -65,7 +65,7 @@ namespace Classes
         /// <summary>
         /// Index of the next animation frame; GetBitMap wraps it to the frame count before drawing.
         /// </summary>
-        int i;
+        int frameIndex;
         string _nombre;
         string _numero;
         string _claveProducto;
@@ -89,7 +89,7 @@ namespace Classes
 
         public Tanque()
         {
-            this.i = 0;
+            this.frameIndex = 0;
             this._nombre = "Unknown";
             this._numero = "00";
             this._claveProducto = "00000";
@@ -222,8 +222,8 @@ namespace Classes
                 return 0;
             // With 7300 available of 10000 capacity this gives 73; a volume above capacity gives
             // more than 100.
-            var num = checked((int)Math.Round(this._volumenDisponible / this.Capacidad * 100.0));
-            return Conversions.ToInteger(this.Round(num, 10));
+            var porcentaje = checked((int)Math.Round(this._volumenDisponible / this.Capacidad * 100.0));
+            return Conversions.ToInteger(this.Round(porcentaje, 10));
         }
 
         /// <summary>
@@ -232,13 +232,13 @@ namespace Classes
         /// </summary>
         public object Round(int num, int multiplo)
         {
-            var num2 = 0;
+            var result = 0;
             while (num >= multiplo)
             {
-                num2 = checked(num2 + multiplo);
+                result = checked(result + multiplo);
                 num = checked(num - multiplo);
             }
-            return num2;
+            return result;
         }
 
         /// <summary>
@@ -303,7 +303,7 @@ namespace Classes
                     }
             }
             // Percentages that match no case keep result 0 and so also start at frame 1.
-            result = checked(result + 1);
+            result = result + 1;
             return result;
         }
 
@@ -327,11 +327,9 @@ namespace Classes
                 {
                     if (!this.DeliveryInProgress)
                     {
-                        var num = iniIndex;
                         // Four consecutive frames from the start index make the fill-level
                         // animation, for example 21 to 24 at fifty percent.
-                        var num2 = checked(iniIndex + 3);
-                        for (var i = num; i <= num2; i = checked(i + 1))
+                        for (var i = iniIndex; i <= iniIndex + 3; i++)
                         {
                             this._imageList.Add(Resources.GetResource("diesel" + i.ToString().PadLeft(4, '0')));
                         }
@@ -340,12 +338,10 @@ namespace Classes
                     {
                         // While a delivery is in progress frames 45 to 50 are shown instead,
                         // regardless of level.
-                        var num3 = 45;
-                        do
+                        for (var i = 45; i <= 50; i++)
                         {
-                            this._imageList.Add(Resources.GetResource("diesel" + num3.ToString().PadLeft(4, '0')));
-                            num3 = checked(num3 + 1);
-                        } while (num3 <= 50);
+                            this._imageList.Add(Resources.GetResource("diesel" + i.ToString().PadLeft(4, '0')));
+                        }
                     }
                 }
                 else
@@ -354,21 +350,17 @@ namespace Classes
                     {
                         if (!this.DeliveryInProgress)
                         {
-                            var num5 = iniIndex;
-                            var num6 = checked(iniIndex + 3);
-                            for (var i = num5; i <= num6; i = checked(i + 1))
+                            for (var i = iniIndex; i <= iniIndex + 3; i++)
                             {
                                 this._imageList.Add(Resources.GetResource("magna" + i.ToString().PadLeft(4, '0')));
                             }
                         }
                         else
                         {
-                            int num7 = 45;
-                            do
+                            for (var i = 45; i <= 50; i++)
                             {
-                                this._imageList.Add(Resources.GetResource("magna" + num7.ToString().PadLeft(4, '0')));
-                                num7 = checked(num7 + 1);
-                            } while (num7 <= 50);
+                                this._imageList.Add(Resources.GetResource("magna" + i.ToString().PadLeft(4, '0')));
+                            }
                         }
                     }
                     else
@@ -377,21 +369,17 @@ namespace Classes
                         {
                             if (!(this.DeliveryInProgress))
                             {
-                                var num9 = iniIndex;
-                                var num10 = checked(iniIndex + 3);
-                                for (var i = num9; i <= num10; i = checked(i + 1))
+                                for (var i = iniIndex; i <= iniIndex + 3; i++)
                                 {
                                     this._imageList.Add(Resources.GetResource("premium" + i.ToString().PadLeft(4, '0')));
                                 }
                             }
                             else
                             {
-                                int num11 = 45;
-                                do
+                                for (var i = 45; i <= 50; i++)
                                 {
-                                    this._imageList.Add(Resources.GetResource("premium" + num11.ToString().PadLeft(4, '0')));
-                                    num11 = checked(num11 + 1);
-                                } while (num11 <= 50);
+                                    this._imageList.Add(Resources.GetResource("premium" + i.ToString().PadLeft(4, '0')));
+                                }
                             }
                         }
                         else
@@ -416,9 +404,7 @@ namespace Classes
             int iniIndex = this.GetIniIndex();
             if (this._claveProducto.Equals("34006"))
             {
-                var num = iniIndex;
-                var num2 = checked(iniIndex + 3);
-                for (var i = num; i <= num2; i = checked(i + 1))
+                for (var i = iniIndex; i <= iniIndex + 3; i++)
                 {
                     this.DetailsImageList.Add(Resources.GetResource("detalle_diesel" + i.ToString().PadLeft(4, '0')));
                 }
@@ -427,9 +413,7 @@ namespace Classes
             {
                 if (this._claveProducto.Equals("32011"))
                 {
-                    var num3 = iniIndex;
-                    var num4 = checked(iniIndex + 3);
-                    for (var i = num3; i <= num4; i = checked(i + 1))
+                    for (var i = iniIndex; i <= iniIndex + 3; i++)
                     {
                         this.DetailsImageList.Add(Resources.GetResource("detalle_magna" + i.ToString().PadLeft(4, '0')));
                     }
@@ -438,9 +422,7 @@ namespace Classes
                 {
                     if (this._claveProducto.Equals("32012"))
                     {
-                        var num5 = iniIndex;
-                        var num6 = checked(iniIndex + 3);
-                        for (var i = num5; i <= num6; i = checked(i + 1))
+                        for (var i = iniIndex; i <= iniIndex + 3; i++)
                         {
                             this.DetailsImageList.Add(Resources.GetResource("detalle_premium" + i.ToString().PadLeft(4, '0')));
                         }
@@ -456,18 +438,17 @@ namespace Classes
             var font = new Font("Arial", 9f, FontStyle.Regular);
             // Wraps the index because the frame count changes between four and six as delivery
             // state changes.
-            this.i %= this._imageList.Count;
+            this.frameIndex %= this._imageList.Count;
             // A missing or bad frame is logged and the tank is still drawn with its text.
             try
             {
-                graphics.DrawImage(this._imageList[this.i], 0, -13);
+                graphics.DrawImage(this._imageList[this.frameIndex], 0, -13);
             }
-            catch (Exception exception1)
+            catch (Exception exception)
             {
-                var exception = exception1;
                 ErrorHandler.WriteEventLog(" error en drawImage " + exception.ToString(), EventLogEntryType.Error);
             }
-            graphics.DrawString(this.Numero.ToString().PadLeft(2, '0') + " " + this.Nombre, font, Brushes.DarkBlue, 5f, 173f);
+            graphics.DrawString(this.Numero.PadLeft(2, '0') + " " + this.Nombre, font, Brushes.DarkBlue, 5f, 173f);
             // The format shows zero for zero or negative volumes; reading the volume also rebuilds
             // the frames before the next call.
             graphics.DrawString("Volumen: " + String.Format("{0:######,###.###;0;0}", this.VolumenDisponible), font, Brushes.DarkBlue, 5f, 188f);
@@ -480,7 +461,7 @@ namespace Classes
                 {
                     // The alarm overlay frame follows the same counter as the tank frames,
                     // one-based.
-                    graphics.DrawImage(Resources.GetResource("alarma" + checked(this.i + 1).ToString().PadLeft(4, '0')), 0, -13);
+                    graphics.DrawImage(Resources.GetResource("alarma" + (this.frameIndex + 1).ToString().PadLeft(4, '0')), 0, -13);
                 }
                 // A tank rounded down to zero shows "1%" rather than "0%".
                 if (this.GetPorcentaje() == 0)
@@ -492,7 +473,7 @@ namespace Classes
                     graphics.DrawString(Conversions.ToString(this.GetPorcentaje()) + "%", font, Brushes.WhiteSmoke, 102f, 72f);
                 }
             }
-            this.i = checked(this.i + 1);
+            this.frameIndex++;
             font.Dispose();
             graphics.Dispose();
             return bitmap;
@@ -519,13 +500,10 @@ namespace Classes
                 this._LeakTestInProgress = tan.LeakTestInProgress;
                 this._InvalidFuelHeightAlarm = tan.InvalidFuelHeightAlarm;
             }
-            catch (Exception exception1)
+            catch (Exception)
             {
-                var exception = exception1;
                 // Any failure during the copy is swallowed, leaving fields before the failing one
                 // already overwritten.
-                ProjectData.SetProjectError(exception);
-                ProjectData.ClearProjectError();
             }                        
         }
 
