@@ -21,8 +21,7 @@ Public Class RemoteClient
         ' Connecting happens in the constructor. If it fails, a message box is shown and an
         ' exception is thrown.
         m_client = New TcpClient(m_server, m_puerto)
-        Dim myThreadDelegate As New ThreadStart(AddressOf Polea)
-        Dim myPoller As New Thread(myThreadDelegate)
+        Dim myPoller As New Thread(AddressOf Polea)
         myPoller.IsBackground = True
         myPoller.Start()
     End Sub
@@ -44,7 +43,7 @@ Public Class RemoteClient
             Try
                 Dim chatStream As NetworkStream = m_client.GetStream()
                 Dim inStream(m_client.ReceiveBufferSize) As Byte
-                Dim bytes As Integer = CInt(chatStream.Read(inStream, 0, m_client.ReceiveBufferSize))
+                Dim bytes As Integer = chatStream.Read(inStream, 0, m_client.ReceiveBufferSize)
                 If bytes > 0 Then
                     Dim str_Atendido As String
                     str_Atendido = Encoding.ASCII.GetString(inStream, 0, bytes)
