@@ -58,9 +58,9 @@ Public Class Incon
     ''' </summary>
     Public Function ClearDeliveryReports() As Boolean Implements IProtocol.ClearDeliveryReports
         Try
-            Dim x As String = SOH & "16" & "0"
-            SendCommand(x)
-            currentCommand = x
+            Dim cmd As String = SOH & "16" & "0"
+            SendCommand(cmd)
+            currentCommand = cmd
             WaitForResponse()
 
         Catch ex As Exception
@@ -309,8 +309,7 @@ Public Class Incon
         End Get
     End Property
     Public Function TankStatusReport(ByVal numeroTanque As String) As List(Of TankAlarmType) Implements IProtocol.TankStatusReport
-        Dim x As New List(Of TankAlarmType)
-        Return x
+        Return New List(Of TankAlarmType)
     End Function
 
 #End Region
