@@ -260,7 +260,7 @@ Public Class Incon
         ErrorHandler.WriteEventLog("InventoryReport " & cmd & " , " & response, EventLogEntryType.Warning)
 
         Try
-            EventLog.WriteEntry("EvdaRa", response.ToString)
+            EventLog.WriteEntry("EvdaRa", response)
 
             Dim i As Integer
             Dim sAux As String = ""

@@ -529,7 +529,7 @@ Public Class VeederRoot
                     sensor = New Classes.Sensor()
                     sensor.Number = response.Substring(0, 2)
                     response = response.Substring(2)
-                    Utilities.ErrorHandler.WriteEventLog("Comando VeederRoot: " & response.ToString(), EventLogEntryType.Warning)
+                    Utilities.ErrorHandler.WriteEventLog("Comando VeederRoot: " & response, EventLogEntryType.Warning)
                     If response.Substring(0, 4).Equals("0000") Then
                         sensor.Normal = True
                     ElseIf response.Substring(0, 4).Equals("0001") Then
