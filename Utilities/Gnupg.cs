@@ -192,15 +192,15 @@ namespace Utilities
             string gpgExePath;
             gpgExePath = path + "gpg.exe";
 			
-			var startInfospecs = new ProcessStartInfo(gpgExePath, gpgOptions);
+			var startInfo = new ProcessStartInfo(gpgExePath, gpgOptions);
 
-			startInfospecs.WorkingDirectory = path;
-			startInfospecs.CreateNoWindow = true;
-			startInfospecs.UseShellExecute = false;
-			startInfospecs.RedirectStandardInput = true;
-			startInfospecs.RedirectStandardError = true;
+			startInfo.WorkingDirectory = path;
+			startInfo.CreateNoWindow = true;
+			startInfo.UseShellExecute = false;
+			startInfo.RedirectStandardInput = true;
+			startInfo.RedirectStandardError = true;
 
-			_processObject = Process.Start(startInfospecs);
+			_processObject = Process.Start(startInfo);
             _processObject.StandardInput.WriteLine(pwData);
 			_processObject.StandardInput.Flush();
 			_processObject.StandardInput.Close();
@@ -402,18 +402,18 @@ namespace Utilities
 			string gpgExePath;
             gpgExePath = gpgPath+"\\gpg.exe";
 			
-			var startInfospecs = new ProcessStartInfo(gpgExePath, gpgOptions);
+			var startInfo = new ProcessStartInfo(gpgExePath, gpgOptions);
 
-			startInfospecs.WorkingDirectory = gpgPath + @"\";
-			startInfospecs.CreateNoWindow = true;
-			startInfospecs.UseShellExecute = false;
-			startInfospecs.RedirectStandardInput = true;
-			startInfospecs.RedirectStandardOutput = true;
-			startInfospecs.RedirectStandardError = true;
+			startInfo.WorkingDirectory = gpgPath + @"\";
+			startInfo.CreateNoWindow = true;
+			startInfo.UseShellExecute = false;
+			startInfo.RedirectStandardInput = true;
+			startInfo.RedirectStandardOutput = true;
+			startInfo.RedirectStandardError = true;
 
 			try 
 			{
-				_processObject = Process.Start(startInfospecs);
+				_processObject = Process.Start(startInfo);
 			}
             catch (Exception ex)
             {
@@ -484,16 +484,16 @@ namespace Utilities
             string gpgExePath;
             gpgExePath = gpgPath+"\\gpg.exe";
             
-            var startInfospecs = new ProcessStartInfo(gpgExePath, gpgOptions);
+            var startInfo = new ProcessStartInfo(gpgExePath, gpgOptions);
 
-            startInfospecs.WorkingDirectory = gpgPath + @"\";
-            startInfospecs.CreateNoWindow = true;
-            startInfospecs.UseShellExecute = false;
-            startInfospecs.RedirectStandardInput = true;
-            startInfospecs.RedirectStandardOutput = true;
-            startInfospecs.RedirectStandardError = true;
+            startInfo.WorkingDirectory = gpgPath + @"\";
+            startInfo.CreateNoWindow = true;
+            startInfo.UseShellExecute = false;
+            startInfo.RedirectStandardInput = true;
+            startInfo.RedirectStandardOutput = true;
+            startInfo.RedirectStandardError = true;
 
-            _processObject = Process.Start(startInfospecs);
+            _processObject = Process.Start(startInfo);
 
             _outputString = "";
             _errorString = "";
@@ -567,15 +567,15 @@ namespace Utilities
             string gpgExePath;
             gpgExePath = gpgPath+"\\gpg.exe";
 
-			var startInfospecs = new ProcessStartInfo(gpgExePath, gpgOptions);
+			var startInfo = new ProcessStartInfo(gpgExePath, gpgOptions);
 
-			startInfospecs.WorkingDirectory = gpgPath + @"\";
-			startInfospecs.CreateNoWindow = true;
-			startInfospecs.UseShellExecute = false;
-			startInfospecs.RedirectStandardOutput = true;
-			startInfospecs.RedirectStandardError = true;
+			startInfo.WorkingDirectory = gpgPath + @"\";
+			startInfo.CreateNoWindow = true;
+			startInfo.UseShellExecute = false;
+			startInfo.RedirectStandardOutput = true;
+			startInfo.RedirectStandardError = true;
 
-			_processObject = Process.Start(startInfospecs);
+			_processObject = Process.Start(startInfo);
 
 			_outputString = "";
 			_errorString = "";
@@ -640,16 +640,16 @@ namespace Utilities
             gpgExePath = gpgPath+"\\gpg.exe";
 
             
-            var startInfospecs = new ProcessStartInfo(gpgExePath, gpgOptions);
+            var startInfo = new ProcessStartInfo(gpgExePath, gpgOptions);
 
-            startInfospecs.WorkingDirectory = gpgPath + @"\";
-            startInfospecs.CreateNoWindow = true;
-            startInfospecs.UseShellExecute = false;
-            startInfospecs.RedirectStandardInput = true;
-            startInfospecs.RedirectStandardOutput = true;
-            startInfospecs.RedirectStandardError = true;
+            startInfo.WorkingDirectory = gpgPath + @"\";
+            startInfo.CreateNoWindow = true;
+            startInfo.UseShellExecute = false;
+            startInfo.RedirectStandardInput = true;
+            startInfo.RedirectStandardOutput = true;
+            startInfo.RedirectStandardError = true;
 
-            _processObject = Process.Start(startInfospecs);
+            _processObject = Process.Start(startInfo);
 
             var ThreadDelegate1 = new ThreadStart(this.StandardOutputReader);
             var thread1 = new Thread(ThreadDelegate1);
@@ -709,15 +709,15 @@ namespace Utilities
             string gpgExePath;
             gpgExePath = gpgPath+"\\gpg.exe";
 
-            var startInfospecs = new ProcessStartInfo(gpgExePath, gpgOptions);
+            var startInfo = new ProcessStartInfo(gpgExePath, gpgOptions);
 
-            startInfospecs.WorkingDirectory = gpgPath + @"\";
-            startInfospecs.CreateNoWindow = true;
-            startInfospecs.UseShellExecute = false;
-            startInfospecs.RedirectStandardInput = true;
-            startInfospecs.RedirectStandardError = true;
+            startInfo.WorkingDirectory = gpgPath + @"\";
+            startInfo.CreateNoWindow = true;
+            startInfo.UseShellExecute = false;
+            startInfo.RedirectStandardInput = true;
+            startInfo.RedirectStandardError = true;
 
-            _processObject = Process.Start(startInfospecs);
+            _processObject = Process.Start(startInfo);
 
             _processObject.StandardInput.WriteLine(inputText);
             _processObject.StandardInput.Flush();
