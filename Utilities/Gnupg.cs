@@ -206,15 +206,14 @@ namespace Utilities
 			_processObject.StandardInput.Close();
 			
 			_errorString = "";
-			var ThreadDelegate1 = new ThreadStart(this.StandardErrorReader);
-			var thread1 = new Thread(ThreadDelegate1);
-            thread1.Start();
+			var errorThread = new Thread(this.StandardErrorReader);
+            errorThread.Start();
 
 			if ((_processObject.WaitForExit(ProcessTimeOutMilliseconds) )) 
             {
-				if (!thread1.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
+				if (!errorThread.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
                 {
-					thread1.Abort();
+					errorThread.Abort();
 				}
 				
 			} 
@@ -224,9 +223,9 @@ namespace Utilities
 				_errorString = "Timed out after " + ProcessTimeOutMilliseconds + " milliseconds";
 				_processObject.Kill();
 				_processObject.WaitForExit();
-				if (thread1.IsAlive) 
+				if (errorThread.IsAlive) 
                 {
-					thread1.Abort();
+					errorThread.Abort();
 				}
 			}
 			
@@ -423,22 +422,20 @@ namespace Utilities
 			// Nothing is written to gpg: a question it asks (such as overwriting the output) gets its default answer.
 			_processObject.StandardInput.Close();
 	
-			var ThreadDelegate1 = new ThreadStart(this.StandardOutputReader);
-			var thread1 = new Thread(ThreadDelegate1);
-            thread1.Start();
-			var ThreadDelegate2 = new ThreadStart(this.StandardErrorReader);
-			var thread2 = new Thread(ThreadDelegate2);
-            thread2.Start();
+			var outputThread = new Thread(this.StandardOutputReader);
+            outputThread.Start();
+			var errorThread = new Thread(this.StandardErrorReader);
+            errorThread.Start();
 
 			if ((_processObject.WaitForExit(ProcessTimeOutMilliseconds) )) 
             {
-				if (!thread1.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)) )) 
+				if (!outputThread.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)) )) 
                 {
-					thread1.Abort();
+					outputThread.Abort();
 				}
-				if (!thread2.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)) )) 
+				if (!errorThread.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)) )) 
                 {
-					thread2.Abort();
+					errorThread.Abort();
 				}
 			} 
             else 
@@ -447,13 +444,13 @@ namespace Utilities
 				_errorString = "Timed out after " + ProcessTimeOutMilliseconds + " milliseconds";
 				_processObject.Kill();
 				_processObject.WaitForExit();
-				if (thread1.IsAlive) 
+				if (outputThread.IsAlive) 
                 {
-					thread1.Abort();
+					outputThread.Abort();
 				}
-				if (thread2.IsAlive) 
+				if (errorThread.IsAlive) 
                 {
-					thread2.Abort();
+					errorThread.Abort();
 				}
 			}
 			
@@ -497,13 +494,11 @@ namespace Utilities
 
             _outputString = "";
             _errorString = "";
-            var ThreadDelegate1 = new ThreadStart(this.StandardOutputReader);
-            var thread1 = new Thread(ThreadDelegate1);
-            thread1.Start();
+            var outputThread = new Thread(this.StandardOutputReader);
+            outputThread.Start();
 
-            var ThreadDelegate2 = new ThreadStart(this.StandardErrorReader);
-            var thread2 = new Thread(ThreadDelegate2);
-            thread2.Start();
+            var errorThread = new Thread(this.StandardErrorReader);
+            errorThread.Start();
 
             if (_passphrase != null && (string.CompareOrdinal(_passphrase,"")!=0))
             {
@@ -517,13 +512,13 @@ namespace Utilities
 
             if ((_processObject.WaitForExit(ProcessTimeOutMilliseconds)))
             {
-                if (!thread1.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
+                if (!outputThread.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
                 {
-                    thread1.Abort();
+                    outputThread.Abort();
                 }
-                if (!thread2.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
+                if (!errorThread.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
                 {
-                    thread2.Abort();
+                    errorThread.Abort();
                 }
             }
             else
@@ -532,13 +527,13 @@ namespace Utilities
                 _errorString = "Timed out after " + ProcessTimeOutMilliseconds + " milliseconds";
                 _processObject.Kill();
                 _processObject.WaitForExit();
-                if (thread1.IsAlive) 
+                if (outputThread.IsAlive) 
                 {
-                    thread1.Abort();
+                    outputThread.Abort();
                 }
-                if (thread2.IsAlive) 
+                if (errorThread.IsAlive) 
                 {
-                    thread2.Abort();
+                    errorThread.Abort();
                 }
             }
 
@@ -579,23 +574,21 @@ namespace Utilities
 
 			_outputString = "";
 			_errorString = "";
-			var ThreadDelegate1 = new ThreadStart(this.StandardOutputReader);
-			var thread1 = new Thread(ThreadDelegate1);
-            thread1.Start();
+			var outputThread = new Thread(this.StandardOutputReader);
+            outputThread.Start();
 
-			var ThreadDelegate2 = new ThreadStart(this.StandardErrorReader);
-			var thread2 = new Thread(ThreadDelegate2);
-            thread2.Start();
+			var errorThread = new Thread(this.StandardErrorReader);
+            errorThread.Start();
 
 			if ((_processObject.WaitForExit(ProcessTimeOutMilliseconds))) 
             {
-				if (!thread1.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
+				if (!outputThread.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
                 {
-					thread1.Abort();
+					outputThread.Abort();
 				}
-				if (!thread2.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
+				if (!errorThread.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
                 {
-					thread2.Abort();
+					errorThread.Abort();
 				}
 			} 
             else 
@@ -604,13 +597,13 @@ namespace Utilities
 				_errorString = "Timed out after " + ProcessTimeOutMilliseconds + " milliseconds";
 				_processObject.Kill();
 				_processObject.WaitForExit();
-				if (thread1.IsAlive) 
+				if (outputThread.IsAlive) 
                 {
-					thread1.Abort();
+					outputThread.Abort();
 				}
-				if (thread2.IsAlive) 
+				if (errorThread.IsAlive) 
                 {
-					thread2.Abort();
+					errorThread.Abort();
 				}
 			}
 			
@@ -651,22 +644,20 @@ namespace Utilities
 
             _processObject = Process.Start(startInfo);
 
-            var ThreadDelegate1 = new ThreadStart(this.StandardOutputReader);
-            var thread1 = new Thread(ThreadDelegate1);
-            thread1.Start();
-            var ThreadDelegate2 = new ThreadStart(this.StandardErrorReader);
-            var thread2 = new Thread(ThreadDelegate2);
-            thread2.Start();
+            var outputThread = new Thread(this.StandardOutputReader);
+            outputThread.Start();
+            var errorThread = new Thread(this.StandardErrorReader);
+            errorThread.Start();
 
             if ((_processObject.WaitForExit(ProcessTimeOutMilliseconds)))
             {
-                if (!thread1.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
+                if (!outputThread.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
                 {
-                    thread1.Abort();
+                    outputThread.Abort();
                 }
-                if (!thread2.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
+                if (!errorThread.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
                 {
-                    thread2.Abort();
+                    errorThread.Abort();
                 }
             }
             else
@@ -675,13 +666,13 @@ namespace Utilities
                 _errorString = "Timed out after " + ProcessTimeOutMilliseconds + " milliseconds";
                 _processObject.Kill();
                 _processObject.WaitForExit();
-                if (thread1.IsAlive) 
+                if (outputThread.IsAlive) 
                 {
-                    thread1.Abort();
+                    outputThread.Abort();
                 }
-                if (thread2.IsAlive) 
+                if (errorThread.IsAlive) 
                 {
-                    thread2.Abort();
+                    errorThread.Abort();
                 }
             }
 
@@ -723,15 +714,14 @@ namespace Utilities
             _processObject.StandardInput.Flush();
             _processObject.StandardInput.Close();
             _errorString = "";
-            var ThreadDelegate2 = new ThreadStart(this.StandardErrorReader);
-            var thread2 = new Thread(ThreadDelegate2);
-            thread2.Start();
+            var errorThread = new Thread(this.StandardErrorReader);
+            errorThread.Start();
 
             if ((_processObject.WaitForExit(ProcessTimeOutMilliseconds)))
             {
-                if (!thread2.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
+                if (!errorThread.Join(System.Convert.ToInt32(Math.Round(ProcessTimeOutMilliseconds / 2d)))) 
                 {
-                    thread2.Abort();
+                    errorThread.Abort();
                 }
             }
             else
@@ -740,9 +730,9 @@ namespace Utilities
                 _errorString = "Timed out after " + ProcessTimeOutMilliseconds + " milliseconds";
                 _processObject.Kill();
                 _processObject.WaitForExit();
-                if (thread2.IsAlive) 
+                if (errorThread.IsAlive) 
                 {
-                    thread2.Abort();
+                    errorThread.Abort();
                 }
             }
 
