@@ -19,7 +19,7 @@ Public Class SocksClient
                 Dim ns As NetworkStream = m_client.GetStream()
                 Dim bytes(m_client.ReceiveBufferSize) As Byte
                 Dim bytesLeidos As Integer = ns.Read(bytes, 0,
-                  CInt(m_client.ReceiveBufferSize))
+                  m_client.ReceiveBufferSize)
                 If bytesLeidos > 0 Then
                     Dim cadena As String = System.Text.Encoding.ASCII.GetString(bytes, 0, bytesLeidos)
                     m_Buffer += cadena
@@ -88,8 +88,7 @@ Public Class SocksServer
                 Dim tcpC As TcpClient = servidor.AcceptTcpClient()
                 RaiseEvent ConeccionNueva(tcpC)
                 Dim rh As New SocksClient(tcpC)
-                Dim rt As New Threading.ThreadStart(AddressOf rh.Polea)
-                Dim t As New Threading.Thread(rt)
+                Dim t As New Threading.Thread(AddressOf rh.Polea)
                 t.IsBackground = True
                 t.Start()
             Catch ex As Exception
