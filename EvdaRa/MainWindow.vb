@@ -183,9 +183,7 @@ herr:
     Private IsControlPressed As Boolean
     Private formConfiguracion As Configuracion
     Private loadForm As Boolean
-    Private backgroundThread As ThreadStart
     Private bThread As Thread
-    Private ServerbackgroundThread As ThreadStart
     Private ServerbThread As Thread
     Public Tanques As System.Collections.Generic.List(Of Classes.Tanque)
     Private cTanque As Controllers.TanquesController
@@ -331,8 +329,7 @@ herr:
     End Sub
 
     Public Sub EnableServer()
-        ServerbackgroundThread = New ThreadStart(AddressOf Server.Main)
-        ServerbThread = New Thread(ServerbackgroundThread)
+        ServerbThread = New Thread(AddressOf Server.Main)
         ServerbThread.IsBackground = True
         ServerbThread.Start()
     End Sub
@@ -517,8 +514,7 @@ herr:
                 ShowLabels(False)
                 Me.Update()
 
-                backgroundThread = New ThreadStart(AddressOf cvController.SendAllFiles)
-                bThread = New Thread(backgroundThread)
+                bThread = New Thread(AddressOf cvController.SendAllFiles)
                 ' Sending runs on a background thread so the UI keeps painting. As a background
                 ' thread it does not keep the process alive on exit.
                 bThread.IsBackground = True
