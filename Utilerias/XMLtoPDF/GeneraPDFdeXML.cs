@@ -289,15 +289,15 @@ namespace XMLtoPDF
                 // The first attribute is only printed. It is never checked for the product key or
                 // the amounts, so those must come later.
                 navNodoCV.MoveToFirstAttribute();
-                PdfPCell tbl1_Cell1 = new PdfPCell(new Phrase(navNodoCV.Value, FNormal));
-                tbl1_Cell1.BorderWidth = 0;
-                tbl2.AddCell(tbl1_Cell1);
+                PdfPCell tbl2_Cell1 = new PdfPCell(new Phrase(navNodoCV.Value, FNormal));
+                tbl2_Cell1.BorderWidth = 0;
+                tbl2.AddCell(tbl2_Cell1);
 
                 while (navNodoCV.MoveToNextAttribute())
                 {
-                    PdfPCell tbl1_Cell1Datos = new PdfPCell(new Phrase(navNodoCV.Value, FNormal));
-                    tbl1_Cell1Datos.BorderWidth = 0;
-                    tbl2.AddCell(tbl1_Cell1Datos);
+                    PdfPCell tbl2_Cell1Datos = new PdfPCell(new Phrase(navNodoCV.Value, FNormal));
+                    tbl2_Cell1Datos.BorderWidth = 0;
+                    tbl2.AddCell(tbl2_Cell1Datos);
 
                     // claveProductoPEMEX must come before the two sums in attribute order.
                     // Otherwise the sums go to the product of an earlier header, or are dropped.
