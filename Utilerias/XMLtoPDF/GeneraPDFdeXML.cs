@@ -347,39 +347,39 @@ namespace XMLtoPDF
             Chunk glue3 = new Chunk("Total Vol. Despachado 32011: ", FEncab);
             // The number is formatted with the current culture's default double format, with no
             // rounding.
-            Chunk glue4 = new Chunk(Convert.ToString(sumVenta32011+ " lts."), FNormal);
+            Chunk glue4 = new Chunk(sumVenta32011+ " lts.", FNormal);
             Phrase phrase2 = new Phrase(glue3);
             phrase2.Add(glue4);
             document.Add(phrase2);
 
             glue3 = new Chunk(" Total Ventas 32011: ", FEncab);
-            glue4 = new Chunk(Convert.ToString("$"+totVenta32011), FNormal);
+            glue4 = new Chunk("$"+totVenta32011, FNormal);
             phrase2 = new Phrase(glue3);
             phrase2.Add(glue4);
             document.Add(phrase2);
             document.Add(new Paragraph(""));
 
             glue3 = new Chunk("Total Vol. Despachado 32012: ", FEncab);
-            glue4 = new Chunk(Convert.ToString(sumVenta32012 + " lts."), FNormal);
+            glue4 = new Chunk(sumVenta32012 + " lts.", FNormal);
             phrase2 = new Phrase(glue3);
             phrase2.Add(glue4);
             document.Add(phrase2);
 
             glue3 = new Chunk(" Total Ventas 32012: ", FEncab);
-            glue4 = new Chunk(Convert.ToString("$" + totVenta32012), FNormal);
+            glue4 = new Chunk("$" + totVenta32012, FNormal);
             phrase2 = new Phrase(glue3);
             phrase2.Add(glue4);
             document.Add(phrase2);
             document.Add(new Paragraph(""));
 
             glue3 = new Chunk("Total Vol. Despachado 34006: ", FEncab);
-            glue4 = new Chunk(Convert.ToString(sumVenta34006 + " lts."), FNormal);
+            glue4 = new Chunk(sumVenta34006 + " lts.", FNormal);
             phrase2 = new Phrase(glue3);
             phrase2.Add(glue4);
             document.Add(phrase2);
 
             glue3 = new Chunk(" Total Ventas 34006: ", FEncab);
-            glue4 = new Chunk(Convert.ToString("$" + totVenta34006), FNormal);
+            glue4 = new Chunk("$" + totVenta34006, FNormal);
             phrase2 = new Phrase(glue3);
             phrase2.Add(glue4);
             document.Add(phrase2);
