@@ -171,27 +171,27 @@ Public Class CapturaDescargas
             ' Val gives 0 for text that does not start with a number, so such text fails these
             ' checks.
             If Val(FolioTextBox.Text) <= 0 Then
-                MsgBox("Introduzca un folio de factura válido.", 48)
+                MsgBox("Introduzca un folio de factura válido.", MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
             If ComboBox1.SelectedIndex < 0 Then
-                MsgBox("Seleccione un tipo de documento.", 48)
+                MsgBox("Seleccione un tipo de documento.", MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
             If Val(VolumenPemexTextBox.Text) <= 0 Then
-                MsgBox("Introduzca un volumen documentado válido.", 48)
+                MsgBox("Introduzca un volumen documentado válido.", MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
             If ClaveVehiculoTextBox.Text.Length = 0 Then
-                MsgBox("Introduzca un vehiculo.", 48)
+                MsgBox("Introduzca un vehiculo.", MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
             If Val(TotalDocumentosTextBox.Text) <= 0 Then
-                MsgBox("Introduzca un total de documentos válido.", 48)
+                MsgBox("Introduzca un total de documentos válido.", MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
             If Val(ImporteTextBox.Text) <= 0 Then
-                MsgBox("Introduzca un Importe.", 48)
+                MsgBox("Introduzca un Importe.", MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
 
@@ -298,7 +298,7 @@ Public Class CapturaDescargas
             Me.Close()
 
         Catch ex As Exception
-            MsgBox(ex.Message, 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
 
@@ -362,7 +362,7 @@ Public Class CapturaDescargas
 
             Return 1
         Catch ex As Exception
-            MsgBox(ex.Message, 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Return 0
         Finally
             Conn.Close()
