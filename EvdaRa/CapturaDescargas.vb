@@ -165,7 +165,7 @@ Public Class CapturaDescargas
     Public Overrides Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim datos As New Parametros_BD
 
-        Dim retraso As Object = 0
+        Dim resultado As Object = 0
 
         Try
             ' Val gives 0 for text that does not start with a number, so such text fails these
@@ -201,15 +201,15 @@ Public Class CapturaDescargas
 
             Dim reg As New Registry("Software\VB and VBA Program Settings\PS2\Ini")
             Dim valor As Object = reg.GetKeyValue("MaximaDiferenciaDescarga")
-            Dim tmp As String
+            Dim diferenciaMaxima As String
 
             If valor Is Nothing Then
-                tmp = 500
+                diferenciaMaxima = 500
             Else
                 ' Without the registry value, or when it is empty, the allowed difference is 500.
                 ' The value "9999" turns the check off.
-                tmp = valor.ToString
-                If tmp = "" Then tmp = "500"
+                diferenciaMaxima = valor.ToString
+                If diferenciaMaxima = "" Then diferenciaMaxima = "500"
             End If
 
 
@@ -238,18 +238,18 @@ Public Class CapturaDescargas
                 con.Close()
             End Try
 
-            If tmp <> "9999" Then
+            If diferenciaMaxima <> "9999" Then
 
                 ' The typed volume is compared with the sum of the grid's received volumes. For
                 ' example, 10000 typed against 9400 received differs by 600, which is over 500, so
                 ' the user is asked.
-                If Math.Abs(CType(datos.VolumenPemex, Double) - Val(VolumenRecepcionTextBox.Text)) > Val(tmp) Then
+                If Math.Abs(CType(datos.VolumenPemex, Double) - Val(VolumenRecepcionTextBox.Text)) > Val(diferenciaMaxima) Then
 
-                    If (MsgBox(" Existe una diferencia mayor a " & tmp & " Entre la descarga y la Captura " & vbNewLine & "Esto puede ser un error , Desea Continuar? ", MsgBoxStyle.YesNo) = MsgBoxResult.No) Then Exit Sub
+                    If (MsgBox(" Existe una diferencia mayor a " & diferenciaMaxima & " Entre la descarga y la Captura " & vbNewLine & "Esto puede ser un error , Desea Continuar? ", MsgBoxStyle.YesNo) = MsgBoxResult.No) Then Exit Sub
 
                     ' The mail goes out only after the user chooses to continue despite the
                     ' difference.
-                    SendMail(" Se capturo la pipa folio = " & datos.Folio.ToString & " con una diferencia mayor a " & tmp & " Recepcion = " & VolumenRecepcionTextBox.Text & ", Capturado = " & datos.VolumenPemex)
+                    SendMail(" Se capturo la pipa folio = " & datos.Folio & " con una diferencia mayor a " & diferenciaMaxima & " Recepcion = " & VolumenRecepcionTextBox.Text & ", Capturado = " & datos.VolumenPemex)
 
                 End If
 
@@ -277,8 +277,8 @@ Public Class CapturaDescargas
 
             ' Every call rewrites the same foliounico rows, so after extra documents the rows hold
             ' the last document's data.
-            retraso = Update_datos(datos)
-            If retraso = 0 Then Exit Sub
+            resultado = Update_datos(datos)
+            If resultado = 0 Then Exit Sub
 
             If Val(TotalDocumentosTextBox.Text) > 1 Then
 
@@ -289,8 +289,8 @@ Public Class CapturaDescargas
                     DescargasDobles.datos = datos
                     DescargasDobles.ShowDialog(Me)
                     datos = DescargasDobles.datos
-                    retraso = Update_datos(datos)
-                    If retraso = 0 Then Exit Sub
+                    resultado = Update_datos(datos)
+                    If resultado = 0 Then Exit Sub
 
                 Next
             End If
@@ -316,11 +316,11 @@ Public Class CapturaDescargas
         Dim f As OdbcCommand
         Dim sGet As Object = "SELECT RFC From Estacion"
 
-        Dim cap_inicial As Microsoft.Win32.RegistryKey
-        cap_inicial = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
+        Dim regIni As Microsoft.Win32.RegistryKey
+        regIni = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
 
         ' ClaveCliente comes from the registry, not from the form.
-        r.ClaveCliente = Convert.ToString(cap_inicial.GetValue("clavepemex"))
+        r.ClaveCliente = Convert.ToString(regIni.GetValue("clavepemex"))
 
         Try
             Conn.Open()
