@@ -20,7 +20,7 @@ Public Class ChecarEnvios
     Dim bini As Integer
     Dim termino As Boolean = False
     Private Sub Obtener_datos()
-        Dim tanques As Integer
+        Dim posicion As Integer
         Dim Buffer As String = "" ' variable general donde se concentraran todos los datos 1 por estacion
         Try
             Buffer = Me.WebBrowser1.Document.GetElementById("maincontent").InnerText
@@ -36,8 +36,8 @@ Public Class ChecarEnvios
         Do
             Buffer_temp = ""
 
-            tanques = InStr(Buffer, "Estado")
-            For i As Integer = tanques + 5 To Buffer.Length - 1
+            posicion = InStr(Buffer, "Estado")
+            For i As Integer = posicion + 5 To Buffer.Length - 1
                 Buffer_temp = Buffer_temp + Buffer(i)
             Next
             Buffer = Buffer_temp
@@ -172,7 +172,7 @@ Public Class ChecarEnvios
         For a = 0 To Tabla.Rows.Count() - 1
 
             Tabla.Rows(a).Cells("Estado").Value = ListBox1.Items(conta)
-            If Tabla.Rows(a).Cells("fecha").Value = Format(DateAdd("d", -1, Now), "dd/MM/yyyy").ToString Then
+            If Tabla.Rows(a).Cells("fecha").Value = Format(DateAdd("d", -1, Now), "dd/MM/yyyy") Then
                 If Tabla.Rows(a).Cells("Estado").Value = "Incompleto" Then
                     Send(Tabla.Rows(a).Cells("fecha").Value)
                 End If
@@ -376,7 +376,7 @@ Public Class ChecarEnvios
 
     End Function
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ChecarEnvios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim reg As RegistryKey
         Dim usuario As String
         Dim passe As String
