@@ -1,7 +1,7 @@
 Imports System.Data.Odbc
 Public Class MostrarFacturas
 
-    Private Sub PaginaPrincipal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub MostrarFacturas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Dim Conectar As New OdbcConnection("Dsn=PS2;uid=ps2")
         Dim Consulta As OdbcCommand
@@ -90,7 +90,7 @@ Public Class MostrarFacturas
         WebBrowser1.Navigate(TablaFacturas.CurrentRow.Cells(3).Value)
     End Sub
 
-    Private Sub TablaFacturas_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TablaFacturas.CellDoubleClick
+    Private Sub TablaFacturas_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TablaFacturas.CellDoubleClick
         ' Double-clicking a column header gives a row index of -1.
         If e.RowIndex < 0 Then Return
         System.Diagnostics.Process.Start(TablaFacturas.Rows(e.RowIndex).Cells("Ubicacion").Value.ToString())
