@@ -118,13 +118,13 @@ Public Class MostrarPPEMEX
     Private Sub Poner_datos(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
 
         Dim regipordefault As Microsoft.Win32.RegistryKey
-        Dim regValue As String
-        Dim regValue1 As String
+        Dim usuario As String
+        Dim contrasena As String
 
         ' Expects this key to exist.
         regipordefault = Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
-        regValue = Convert.ToString(regipordefault.GetValue("clavepemex"))
-        regValue1 = Convert.ToString(regipordefault.GetValue("pswwd"))
+        usuario = Convert.ToString(regipordefault.GetValue("clavepemex"))
+        contrasena = Convert.ToString(regipordefault.GetValue("pswwd"))
         regipordefault.Close()
 
 
@@ -133,9 +133,9 @@ Public Class MostrarPPEMEX
                 Try
                     ' Credentials are filled in only when both values are non-empty and the page
                     ' is served over HTTPS. Otherwise ecr stays 0 and nothing else happens.
-                    If regValue <> "" And regValue1 <> "" AndAlso WebBrowser1.Url.Scheme = Uri.UriSchemeHttps Then
-                        WebBrowser1.Document.GetElementById("usuario").InnerText = regValue
-                        WebBrowser1.Document.GetElementById("contrasena").InnerText = regValue1
+                    If usuario <> "" And contrasena <> "" AndAlso WebBrowser1.Url.Scheme = Uri.UriSchemeHttps Then
+                        WebBrowser1.Document.GetElementById("usuario").InnerText = usuario
+                        WebBrowser1.Document.GetElementById("contrasena").InnerText = contrasena
                         WebBrowser1.Document.GetElementById("botonEntrar").InvokeMember("click")
                         ecr = 1
                         Exit Sub
@@ -190,16 +190,16 @@ Public Class MostrarPPEMEX
     Private Sub WebBrowser2_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser2.DocumentCompleted
         If ecr2 = 0 Then
             Dim regipordefault As Microsoft.Win32.RegistryKey
-            Dim regValue As String
-            Dim regValue1 As String
+            Dim usuario As String
+            Dim contrasena As String
             regipordefault = Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\PS2\Ini", True)
-            regValue = Convert.ToString(regipordefault.GetValue("clavepemex"))
-            regValue1 = Convert.ToString(regipordefault.GetValue("pswwd"))
+            usuario = Convert.ToString(regipordefault.GetValue("clavepemex"))
+            contrasena = Convert.ToString(regipordefault.GetValue("pswwd"))
             regipordefault.Close()
             Try
-                If regValue <> "" And regValue1 <> "" AndAlso WebBrowser2.Url.Scheme = Uri.UriSchemeHttps Then
-                    WebBrowser2.Document.GetElementById("usuario").InnerText = regValue
-                    WebBrowser2.Document.GetElementById("contrasena").InnerText = regValue1
+                If usuario <> "" And contrasena <> "" AndAlso WebBrowser2.Url.Scheme = Uri.UriSchemeHttps Then
+                    WebBrowser2.Document.GetElementById("usuario").InnerText = usuario
+                    WebBrowser2.Document.GetElementById("contrasena").InnerText = contrasena
                     WebBrowser2.Document.GetElementById("botonEntrar").InvokeMember("click")
                     ecr2 = 1
                     Exit Sub
