@@ -211,48 +211,47 @@ Public Class MostrarPPEMEX
 
         If ecr2 = 1 Then
             If numLink < ListaLinks.Count Then
-                Dim temp As String = ""
-                Dim temp1 As String = ""
+                Dim celdaAnterior As String = ""
+                Dim celdaDosAtras As String = ""
                 Dim dtsRemision As New DatosRemision
-                ' Each value cell follows its label cell. temp holds the previous cell's HTML and
-                ' temp1 the one before it, so labels must match the page's HTML exactly, tags and
-                ' accents included.
+                ' Each value cell follows its label cell. celdaAnterior holds the previous cell's HTML
+                ' and celdaDosAtras the one before it, so labels must match the page's HTML exactly,
+                ' tags and accents included.
                 For Each elmnt As HtmlElement In WebBrowser2.Document.GetElementsByTagName("td")
-                    Dim temp2 As String = ""
-                    temp2 = elmnt.InnerHtml
-                    If temp = "<B>Fecha de elaboración:</B>" Then
-                        dtsRemision.Fecha = temp2
-                    ElseIf temp = "<B>Tipo de documento:</B>" Then
-                        dtsRemision.TipoRemision = temp2
-                    ElseIf temp = "<B>Número de remisión:</B>" Then
+                    Dim celda As String = elmnt.InnerHtml
+                    If celdaAnterior = "<B>Fecha de elaboración:</B>" Then
+                        dtsRemision.Fecha = celda
+                    ElseIf celdaAnterior = "<B>Tipo de documento:</B>" Then
+                        dtsRemision.TipoRemision = celda
+                    ElseIf celdaAnterior = "<B>Número de remisión:</B>" Then
                         ' Needs at least four dash-separated parts: "A-B-C-D" gives TAD "A" and
                         ' Folio "D".
-                        Dim arrParsTad() = temp2.Split(New Char() {"-"c})
+                        Dim arrParsTad() = celda.Split(New Char() {"-"c})
                         dtsRemision.TAD = arrParsTad(0)
                         dtsRemision.Folio = arrParsTad(3)
-                    ElseIf temp = "<B>Clave de vehículo:</B>" Then
-                        dtsRemision.Vehiculo = temp2
-                    ElseIf temp = "<B>Volumen facturado:</B>" Then
+                    ElseIf celdaAnterior = "<B>Clave de vehículo:</B>" Then
+                        dtsRemision.Vehiculo = celda
+                    ElseIf celdaAnterior = "<B>Volumen facturado:</B>" Then
                         ' Uses the first space-separated token and parses it with the current
                         ' culture. "20.5 x" gives "20500".
-                        Dim arrParsVolmFact() = temp2.Split(New Char() {" "c})
+                        Dim arrParsVolmFact() = celda.Split(New Char() {" "c})
                         Dim dblVolmFact As Double
                         dblVolmFact = Convert.ToDouble(arrParsVolmFact(0)) * 1000
                         dtsRemision.VolumenFacturado = dblVolmFact.ToString
-                    ElseIf temp = "<B>Producto:</B>" Then
+                    ElseIf celdaAnterior = "<B>Producto:</B>" Then
                         ' Any other product name leaves Producto empty, so FindDescargasXProduto
                         ' drops that record.
-                        Select Case temp2
+                        Select Case celda
                             Case "PX MAGNA" : dtsRemision.Producto = "32011"
                             Case "GASOLINA 87 OCT" : dtsRemision.Producto = "32012"
                             Case "DIESEL AUTOM" : dtsRemision.Producto = "34006"
                         End Select
-                    ElseIf temp1.Contains("Total de registros") Then
-                        dtsRemision.Importe = temp2.Replace("</B>", "").Replace("<B>", "")
+                    ElseIf celdaDosAtras.Contains("Total de registros") Then
+                        dtsRemision.Importe = celda.Replace("</B>", "").Replace("<B>", "")
                     End If
-                    temp1 = temp
-                    temp = temp2
-                    If temp1 Is Nothing Then temp1 = ""
+                    celdaDosAtras = celdaAnterior
+                    celdaAnterior = celda
+                    If celdaDosAtras Is Nothing Then celdaDosAtras = ""
                 Next
 
                 ' Every page adds exactly one record, even if none of its labels matched.
