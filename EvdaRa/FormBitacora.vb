@@ -156,15 +156,13 @@ Public Class FormBitacora
         Dim dat = Date.Parse(FechaInicialPicker.Value.ToShortDateString)
         ' The time part of the picker value is dropped and the start is fixed at 00:01:00. For
         ' example, 15/03 14:30 becomes 15/03 00:01:00.
-        Dim fechaInicial As New DateTime(dat.Year, dat.Month, dat.Day, 0, 1, 0)
-        Return fechaInicial
+        Return New DateTime(dat.Year, dat.Month, dat.Day, 0, 1, 0)
     End Function
 
     Private Function GetFinalDate() As DateTime
         Dim dat = Date.Parse(FechaFinalPicker.Value.ToShortDateString)
         ' The range always ends at the last second of the chosen final day.
-        Dim fechaFinal As New DateTime(dat.Year, dat.Month, dat.Day, 23, 59, 59)
-        Return fechaFinal
+        Return New DateTime(dat.Year, dat.Month, dat.Day, 23, 59, 59)
     End Function
 
     Private Sub ReenviarButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReenviarButton.Click
