@@ -59,7 +59,7 @@ Public Class SeleccionDescargas
                 If Not da.IsDBNull(4) Then
                     ' For example, 1234.567 shows as "1234.57", and a zero volume shows as an
                     ' empty cell.
-                    volumen = Format(da.GetDecimal(4), "#.##").ToString()
+                    volumen = Format(da.GetDecimal(4), "#.##")
                 Else
                     volumen = "NULL"
                 End If
