@@ -7,7 +7,6 @@ Public Class FormBitacora
 
     Private Delegate Sub ChangeResultSetDelegate()
     Private Delegate Sub SetEnabledDelegate(ByVal state As Boolean)
-    Dim backgroundThread As ParameterizedThreadStart
     Dim bThread As Threading.Thread
     Private WithEvents cvController As ControlVolumetricoFactory
 
@@ -192,7 +191,6 @@ Public Class FormBitacora
         bThread = New Threading.Thread(AddressOf cvController.SendAllFiles)
         bThread.IsBackground = True
         bThread.Start()
-        backgroundThread = AddressOf cvController.SendFiles
     End Sub
 
     Private Sub EnviarPDFButton_Click(sender As System.Object, e As System.EventArgs) Handles EnviarPDFButton.Click
