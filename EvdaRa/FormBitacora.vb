@@ -1,4 +1,3 @@
-Imports System.Threading
 Imports Controllers
 Imports Utilities
 Imports PS2Dialog
